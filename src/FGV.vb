@@ -14,6 +14,12 @@ Partial Public Class FGV
     Friend WithEvents AcercaDeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
 
+    Dim b, k, S, Q, n, alpha, theta, kc, kn, yc, yn, y, yf, L, Li, Sc, h, pasox, pasoy, D, T As Double
+    Dim g As Double = 9.81
+    Dim perf As String
+    Dim hx, hy, flecha, xce, yce As Integer
+    Dim dibujo As Graphics
+
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' Val stops at the first character it cannot read and uses only a period as decimal
         ' separator, so blank or non-numeric text gives 0.
