@@ -183,4 +183,14 @@ Public Class Alerta_2_Opciones
         Me.Hide()
     End Sub
 
+    ''' <summary>
+    ''' Shows the question and answers True for "Opción 1" (DialogResult.Yes). The instance is
+    ''' disposed afterwards, so the next question is built again by Load from the current boxes.
+    ''' </summary>
+    Public Function Opcion1() As Boolean
+        Dim respuesta As DialogResult = Me.ShowDialog()
+        Me.Dispose()
+        Return respuesta = DialogResult.Yes
+    End Function
+
 End Class

@@ -88,16 +88,6 @@ Partial Public Class Geom
         Return LTrim(caja.Text) <> ""
     End Function
 
-    ''' <summary>
-    ''' Asks Alerta_2_Opciones, whose Load builds the two options from the boxes of this window.
-    ''' The default instance is disposed after each answer, so the next question is built again.
-    ''' </summary>
-    Private Function Opcion1() As Boolean
-        Dim respuesta As DialogResult = Alerta_2_Opciones.ShowDialog()
-        Alerta_2_Opciones.Dispose()
-        Return respuesta = DialogResult.Yes
-    End Function
-
     Private Sub Btn_G_T_Click(sender As Object, e As EventArgs) Handles Btn_G_T.Click
         Dim b, k, k1, y As Double
         b = Val(TextBox1.Text)
@@ -141,7 +131,7 @@ Partial Public Class Geom
                 ElseIf Hay(TextBox7) Then
                     k = K_Tby_trapecio(Val(TextBox7.Text), b, y)
                 ElseIf Hay(TextBox8) Then
-                    k = If(Opcion1(), K_Rby_trapecio(Val(TextBox8.Text), b, y), KK_Rby_trapecio(Val(TextBox8.Text), b, y))
+                    k = If(Alerta_2_Opciones.Opcion1(), K_Rby_trapecio(Val(TextBox8.Text), b, y), KK_Rby_trapecio(Val(TextBox8.Text), b, y))
                 Else
                     MsgBox("Falta el talud o un tercer parámetro (P, A, T o Rh).")
                     Exit Sub
@@ -173,9 +163,9 @@ Partial Public Class Geom
             ElseIf Hay(TextBox11) Then
                 y = Y_PD_circulo(Val(TextBox11.Text), D)
             ElseIf Hay(TextBox13) Then
-                y = If(Opcion1(), y_inferior_TD_circulo(Val(TextBox13.Text), D), y_superior_TD_circulo(Val(TextBox13.Text), D))
+                y = If(Alerta_2_Opciones.Opcion1(), y_inferior_TD_circulo(Val(TextBox13.Text), D), y_superior_TD_circulo(Val(TextBox13.Text), D))
             ElseIf Hay(TextBox14) Then
-                y = If(Opcion1(), y_RD_Circulo(Val(TextBox14.Text), D), yy_RD_Circulo(Val(TextBox14.Text), D))
+                y = If(Alerta_2_Opciones.Opcion1(), y_RD_Circulo(Val(TextBox14.Text), D), yy_RD_Circulo(Val(TextBox14.Text), D))
             Else
                 MsgBox("Falta el tirante o un segundo parámetro (P, A, T o Rh).")
                 Exit Sub
@@ -184,7 +174,7 @@ Partial Public Class Geom
             If Hay(TextBox12) Then
                 D = D_Ay_Circulo(Val(TextBox12.Text), y)
             ElseIf Hay(TextBox11) Then
-                D = If(Opcion1(), D_Py_Circulo(Val(TextBox11.Text), y), DD_Py_Circulo(Val(TextBox11.Text), y))
+                D = If(Alerta_2_Opciones.Opcion1(), D_Py_Circulo(Val(TextBox11.Text), y), DD_Py_Circulo(Val(TextBox11.Text), y))
             ElseIf Hay(TextBox13) Then
                 D = D_Ty_circulo(Val(TextBox13.Text), y)
             ElseIf Hay(TextBox14) Then
@@ -259,9 +249,9 @@ Partial Public Class Geom
             ElseIf Hay(TextBox22) Then
                 y = y_PD_herradura(Val(TextBox22.Text), D)
             ElseIf Hay(TextBox24) Then
-                y = If(Opcion1(), Y_inf_TD_herradura(Val(TextBox24.Text), D), Y_sup_TD_herradura(Val(TextBox24.Text), D))
+                y = If(Alerta_2_Opciones.Opcion1(), Y_inf_TD_herradura(Val(TextBox24.Text), D), Y_sup_TD_herradura(Val(TextBox24.Text), D))
             ElseIf Hay(TextBox25) Then
-                y = If(Opcion1(), herradura_Yy_RD.Y_RD_herradura(Val(TextBox25.Text), D), herradura_Y_RD.Yy_RD_herradura(Val(TextBox25.Text), D))
+                y = If(Alerta_2_Opciones.Opcion1(), herradura_Yy_RD.Y_RD_herradura(Val(TextBox25.Text), D), herradura_Y_RD.Yy_RD_herradura(Val(TextBox25.Text), D))
             Else
                 MsgBox("Falta el tirante o un segundo parámetro (P, A, T o Rh).")
                 Exit Sub
@@ -270,11 +260,11 @@ Partial Public Class Geom
             If Hay(TextBox23) Then
                 D = D_Ay_herradura(Val(TextBox23.Text), y)
             ElseIf Hay(TextBox22) Then
-                D = If(Opcion1(), D_Py_herradura(Val(TextBox22.Text), y), DD_Py_herradura(Val(TextBox22.Text), y))
+                D = If(Alerta_2_Opciones.Opcion1(), D_Py_herradura(Val(TextBox22.Text), y), DD_Py_herradura(Val(TextBox22.Text), y))
             ElseIf Hay(TextBox24) Then
                 D = D_Ty_herradura(Val(TextBox24.Text), y)
             ElseIf Hay(TextBox25) Then
-                D = If(Opcion1(), D_Ry_herradura(Val(TextBox25.Text), y), DD_Ry_herradura(Val(TextBox25.Text), y))
+                D = If(Alerta_2_Opciones.Opcion1(), D_Ry_herradura(Val(TextBox25.Text), y), DD_Ry_herradura(Val(TextBox25.Text), y))
             Else
                 MsgBox("Falta el diámetro o un segundo parámetro (P, A, T o Rh).")
                 Exit Sub
