@@ -248,6 +248,14 @@ Partial Public Class FGV
         Acerca_de.Show()
     End Sub
 
+    Private Sub Manning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click, Button8.Click, Button10.Click, Button12.Click
+        Manning.Show()
+    End Sub
+
+    Private Sub Coriolis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click, Button9.Click, Button11.Click, Button13.Click
+        Coriolis.Show()
+    End Sub
+
     Private Sub CalculadoraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculadoraToolStripMenuItem.Click
         Shell("C:\WINDOWS\system32\calc.exe", AppWinStyle.NormalFocus)
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class FGV
     ''' Cancels every key except digits, '.', Enter, Backspace and codes 22 and 3. Keys.Enter and
     ''' Keys.Back match Asc because their values, 13 and 8, equal those character codes.
     ''' </summary>
-    Private Sub TextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox24.KeyPress
+    Private Sub TextBox24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox24.KeyPress, TextBox1.KeyPress, TextBox2.KeyPress, TextBox4.KeyPress, TextBox5.KeyPress, TextBox6.KeyPress, TextBox13.KeyPress, TextBox15.KeyPress, TextBox16.KeyPress, TextBox17.KeyPress, TextBox19.KeyPress, TextBox20.KeyPress, TextBox21.KeyPress, TextBox23.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> Keys.Enter) And (Asc(e.KeyChar) <> Keys.Back) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) And Not Char.IsNumber(e.KeyChar) Then
             e.Handled = True
         End If
@@ -26,7 +26,7 @@ Partial Public Class FGV
     ''' <summary>
     ''' Also lets 45, the minus sign, through, as does TextBox38, so a negative value can be typed.
     ''' </summary>
-    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress
+    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress, TextBox3.KeyPress, TextBox14.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> Keys.Enter) And (Asc(e.KeyChar) <> Keys.Back) And (Asc(e.KeyChar) <> 45) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) And Not Char.IsNumber(e.KeyChar) Then
             e.Handled = True
         End If
