@@ -46,37 +46,38 @@ Partial Public Class Vertedores
     ''' button uses the last value typed anywhere: h typed on the triangular tab is what the
     ''' rectangular button sees if its own h box was not edited since.
     ''' </summary>
-    Dim b, Br, h, w, theta, D, a, mu, Q, co, c, phi, g As Double
+    Dim b, Br, h, w, theta, D, a, mu, Q, co, c, phi As Double
+    Dim g As Double = 9.81
 
 #Region "RECTANGULAR"
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         ' Val reads only the leading numeric part, always with '.' as the decimal mark, and gives
         ' 0 for an empty box. Setting AcceptButton makes Enter run this tab's calculation.
         b = Val(TextBox1.Text)
         Me.AcceptButton = Button1
     End Sub
 
-    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
         Br = Val(TextBox2.Text)
         Me.AcceptButton = Button1
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
         h = Val(TextBox3.Text)
         Me.AcceptButton = Button1
     End Sub
 
-    Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs) Handles TextBox4.TextChanged
         w = Val(TextBox4.Text)
         Me.AcceptButton = Button1
     End Sub
 
-    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged
         theta = Val(TextBox5.Text)
         Me.AcceptButton = Button1
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' Correction factor for the weir's inclination. For example, theta = 90 gives 1.1951 −
         ' 0.1951 = 1.0, and theta = 0 gives 1.1951.
@@ -130,17 +131,17 @@ Partial Public Class Vertedores
 
 #Region "TRIANGULAR"
 
-    Private Sub TextBox8_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox8_TextChanged(sender As Object, e As EventArgs) Handles TextBox8.TextChanged
         h = Val(TextBox8.Text)
         Me.AcceptButton = Button2
     End Sub
 
-    Private Sub TextBox9_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox9_TextChanged(sender As Object, e As EventArgs) Handles TextBox9.TextChanged
         w = Val(TextBox9.Text)
         Me.AcceptButton = Button2
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         ' ComboBox1 rejects typing, so Text is only ever a list item. Any item other than these
         ' three leaves theta unchanged.
@@ -154,7 +155,7 @@ Partial Public Class Vertedores
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         ' Math.Tan takes radians, so half the angle is converted from degrees. For example, theta
         ' = 90 and h = 1 give tan(45°) = 1 and c = 1.32.
@@ -170,39 +171,37 @@ Partial Public Class Vertedores
 #End Region
 
 #Region "Combinado"
-    Private Sub TextBox12_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox12_TextChanged(sender As Object, e As EventArgs) Handles TextBox12.TextChanged
         b = Val(TextBox12.Text)
         Me.AcceptButton = Button3
     End Sub
 
-    Private Sub TextBox13_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox13_TextChanged(sender As Object, e As EventArgs) Handles TextBox13.TextChanged
         Br = Val(TextBox13.Text)
         Me.AcceptButton = Button3
     End Sub
 
-    Private Sub TextBox14_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox14_TextChanged(sender As Object, e As EventArgs) Handles TextBox14.TextChanged
         h = Val(TextBox14.Text)
         Me.AcceptButton = Button3
     End Sub
 
-    Private Sub TextBox15_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox15_TextChanged(sender As Object, e As EventArgs) Handles TextBox15.TextChanged
         w = Val(TextBox15.Text)
         Me.AcceptButton = Button3
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs)
-        ' theta is read from ComboBox1, so the angle chosen on the triangular tab also drives the
-        ' combined weir.
-        If ComboBox1.Text = "90" Then
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        If ComboBox2.Text = "90" Then
             theta = 90
-        ElseIf ComboBox1.Text = "60" Then
+        ElseIf ComboBox2.Text = "60" Then
             theta = 60
-        ElseIf ComboBox1.Text = "45" Then
+        ElseIf ComboBox2.Text = "45" Then
             theta = 45
         End If
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
         ' These are the same range branches and formulas as the rectangular weir, without the
         ' inclination factor co.
@@ -251,17 +250,17 @@ Partial Public Class Vertedores
 
 #Region "Cipolletti"
 
-    Private Sub TextBox19_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox19_TextChanged(sender As Object, e As EventArgs) Handles TextBox19.TextChanged
         D = Val(TextBox19.Text)
         Me.AcceptButton = Button4
     End Sub
 
-    Private Sub TextBox20_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox20_TextChanged(sender As Object, e As EventArgs) Handles TextBox20.TextChanged
         h = Val(TextBox20.Text)
         Me.AcceptButton = Button4
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' An h of 0, which an empty box produces, makes D / (110 * h) infinite, and that carries
         ' into Q.
         mu = 0.555 + (D / (110 * h)) + (0.041 * h / D)
@@ -278,17 +277,17 @@ Partial Public Class Vertedores
 #End Region
 
 #Region "Proporcional"
-    Private Sub TextBox24_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox24_TextChanged(sender As Object, e As EventArgs) Handles TextBox24.TextChanged
         a = Val(TextBox24.Text)
         Me.AcceptButton = Button5
     End Sub
 
-    Private Sub TextBox25_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox25_TextChanged(sender As Object, e As EventArgs) Handles TextBox25.TextChanged
         h = Val(TextBox25.Text)
         Me.AcceptButton = Button5
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' The branches are tested in order, so the third one is only reached for 0.61 < h ≤ 0.915.
         ' Heads below 0.061 or above 0.915 fall to Else.
         If h >= 0.061 And h <= 0.244 Then
@@ -330,19 +329,19 @@ Partial Public Class Vertedores
         Acerca_de.Show()
     End Sub
 
-    Private Sub CalculadoraToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CalculadoraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CalculadoraToolStripMenuItem.Click
         Shell("C:\WINDOWS\system32\calc.exe", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub GuradarToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub GuradarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GuradarToolStripMenuItem.Click
         SaveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AbrirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AbrirToolStripMenuItem.Click
         OpenFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         ' StreamWriter creates the file, or overwrites it if it already exists.
         Dim wstream As New System.IO.StreamWriter(SaveFileDialog1.FileName)
         ' Only the rectangular tab writes content. Any other tab leaves an empty file.
@@ -366,7 +365,7 @@ Partial Public Class Vertedores
         wstream.Close()
     End Sub
 
-    Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         Dim rstream As New System.IO.StreamReader(OpenFileDialog1.FileName)
         ' The loader follows the save layout: title line, then alternating label and value lines.
         ' Only the inputs are restored, and results must be recalculated.
@@ -395,7 +394,7 @@ Partial Public Class Vertedores
 
 #Region "Text Box KeyPress"
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' The allowed codes are 46 '.', 13 Enter, 8 Backspace, 22 Ctrl+V and 3 Ctrl+C. Every other
         ' non-numeric key is swallowed. Pasted text bypasses this filter, and Val keeps only its
         ' leading number.
@@ -406,7 +405,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -414,7 +413,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -422,7 +421,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -430,7 +429,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -438,7 +437,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -446,7 +445,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox9_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox9.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -454,7 +453,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox12_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox12.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -462,7 +461,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox13_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -470,7 +469,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox14_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox14.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -478,7 +477,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox15_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox15.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -487,7 +486,7 @@ Partial Public Class Vertedores
     End Sub
 
     Private Sub TextBox19_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox19.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -495,7 +494,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox20_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox20.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -503,7 +502,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox24_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox24.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -511,7 +510,7 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub TextBox25_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles TextBox25.KeyPress
         If (Asc(e.KeyChar) <> 46) And (Asc(e.KeyChar) <> 13) And (Asc(e.KeyChar) <> 8) And (Asc(e.KeyChar) <> 22) And (Asc(e.KeyChar) <> 3) Then
             If Not Char.IsNumber(e.KeyChar) Then
                 e.Handled = True
@@ -519,12 +518,12 @@ Partial Public Class Vertedores
         End If
     End Sub
     Private Sub ComboBox1_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles ComboBox1.KeyPress
         ' Blocking typing limits the angle to the list items.
         e.Handled = True
     End Sub
     Private Sub ComboBox2_KeyPress(ByVal sender As Object, ByVal e As _
-    System.Windows.Forms.KeyPressEventArgs)
+    System.Windows.Forms.KeyPressEventArgs) Handles ComboBox2.KeyPress
         e.Handled = True
     End Sub
 #End Region
