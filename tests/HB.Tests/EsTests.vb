@@ -46,14 +46,4 @@ Public Class EsTests
         Ventanas.graficasEs.Hide()
         es.Hide()
     End Sub
-
-    <Fact>
-    Public Sub CoriolisCopiesAlphaIntoEachTab()
-        Dim c = Ventanas.Coriolis
-        c.Show()
-        c.ComboBox1.SelectedItem = "Trapeciales excavados en tierra"
-        c.Button1.PerformClick()
-        Dim es = Ventanas.Es
-        Assert.Equal({1.1, 1.1, 1.1, 1.1}, {Val(es.TextBox6.Text), Val(es.TextBox13.Text), Val(es.TextBox20.Text), Val(es.TextBox27.Text)})
-    End Sub
 End Class

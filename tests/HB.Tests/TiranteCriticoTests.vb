@@ -26,7 +26,7 @@ Public Class TiranteCriticoTests
     End Sub
 
     <Fact>
-    Public Sub CoriolisCopiesAlphaOfTheChosenChannel()
+    Public Sub CoriolisCopiesAlphaOfTheChosenChannelIntoEveryWindow()
         Dim t = Ventanas.Tirante_Critico
         t.Show()
         t.TabControl1.SelectedIndex = 0
@@ -36,6 +36,12 @@ Public Class TiranteCriticoTests
         c.ComboBox1.SelectedItem = "Herradura"
         c.Button1.PerformClick()
         Assert.Equal({1.07, 1.07, 1.07, 1.07}, {Val(t.TextBox6.Text), Val(t.TextBox18.Text), Val(t.TextBox30.Text), Val(t.TextBox41.Text)})
+        Dim es = Ventanas.Es
+        Assert.Equal({1.07, 1.07, 1.07, 1.07}, {Val(es.TextBox6.Text), Val(es.TextBox13.Text), Val(es.TextBox20.Text), Val(es.TextBox27.Text)})
+        Dim s = Ventanas.Salto_Hidraulico
+        Assert.Equal({1.07, 1.07, 1.07, 1.07}, {Val(s.TextBox5.Text), Val(s.TextBox11.Text), Val(s.TextBox17.Text), Val(s.TextBox23.Text)})
+        Dim f = Ventanas.FGV
+        Assert.Equal({1.07, 1.07, 1.07, 1.07, 1.07}, {Val(f.TextBox6.Text), Val(f.TextBox17.Text), Val(f.TextBox30.Text), Val(f.TextBox41.Text), Val(Ventanas.FEV.TextBox8.Text)})
         Assert.False(c.Visible)
         t.Hide()
     End Sub

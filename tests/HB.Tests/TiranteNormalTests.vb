@@ -69,14 +69,20 @@ Public Class TiranteNormalTests
     End Sub
 
     <Fact>
-    Public Sub ManningCopiesNIntoEachTab()
+    Public Sub ManningCopiesNIntoEveryWindow()
+        Dim fgv = Ventanas.FGV
+        fgv.Show()
+        fgv.TabControl1.SelectedTab = fgv.TabPage1
+        fgv.Button6.PerformClick()
         Dim m = Ventanas.Manning
-        m.Show()
+        Assert.True(m.Visible)
         m.TabControl1.SelectedIndex = 0
         m.TextBox1.Text = "0.013"
         m.Button1.PerformClick()
         Dim t = Ventanas.Tirante_Normal
         Assert.Equal({"0.013", "0.013", "0.013", "0.013"}, {t.TextBox6.Text, t.TextBox18.Text, t.TextBox30.Text, t.TextBox41.Text})
+        Assert.Equal({"0.013", "0.013", "0.013", "0.013", "0.013"}, {fgv.TextBox5.Text, fgv.TextBox16.Text, fgv.TextBox29.Text, fgv.TextBox40.Text, Ventanas.FEV.TextBox7.Text})
+        fgv.Hide()
         Assert.False(m.Visible)
     End Sub
 End Class
