@@ -119,4 +119,17 @@ Public Class FgvTests
         Assert.Equal(t.Length, lineas.Count(Function(l) l.Contains(vbTab & vbTab)) - 1)
         f.Hide()
     End Sub
+    <Theory>
+    <InlineData("TextBox1", "a"c, True)>
+    <InlineData("TextBox1", "-"c, True)>
+    <InlineData("TextBox1", "7"c, False)>
+    <InlineData("TextBox3", "-"c, False)>
+    <InlineData("TextBox14", "x"c, True)>
+    Public Sub InputBoxesTakeOnlyNumbers(caja As String, tecla As Char, rechazada As Boolean)
+        Dim f = Ventanas.FGV
+        Dim c = CType(f.GetType().GetProperty(caja, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), TextBox)
+        Dim e As New KeyPressEventArgs(tecla)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+        Assert.Equal(rechazada, e.Handled)
+    End Sub
 End Class
