@@ -393,5 +393,33 @@ Partial Public Class FGV
         texto.Close()
     End Sub
 
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+        ' Reads back the active tab's report in the layout Guardar writes: two title lines, a label
+        ' line and a value line for each datum, then the "Condición inicial" title, yi and Li. Only
+        ' these inputs come back; Calcular computes the rest again.
+        Dim cajas As TextBox()
+        If TabControl1.SelectedTab Is TabPage1 Then
+            cajas = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7, TextBox11}
+        ElseIf TabControl1.SelectedTab Is TabPage2 Then
+            cajas = {TextBox13, TextBox14, TextBox15, TextBox16, TextBox17, TextBox19, TextBox20}
+        ElseIf TabControl1.SelectedTab Is TabPage3 Then
+            cajas = {TextBox24, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox32, TextBox33}
+        Else
+            cajas = {TextBox37, TextBox38, TextBox39, TextBox40, TextBox41, TextBox43, TextBox44}
+        End If
+
+        Dim rstream As New System.IO.StreamReader(OpenFileDialog1.FileName)
+        rstream.ReadLine()
+        rstream.ReadLine()
+        For i = 0 To cajas.Length - 1
+            If i = cajas.Length - 2 Then
+                rstream.ReadLine()
+            End If
+            rstream.ReadLine()
+            cajas(i).Text = rstream.ReadLine
+        Next
+        rstream.Close()
+    End Sub
+
 
 End Class

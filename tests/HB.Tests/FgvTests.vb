@@ -113,10 +113,14 @@ Public Class FgvTests
         Dim archivo = IO.Path.GetTempFileName()
         Aceptar(f.SaveFileDialog1, archivo)
         Dim lineas = IO.File.ReadAllLines(archivo)
-        IO.File.Delete(archivo)
         Assert.Contains("*********Datos_Trapecial**********", lineas)
         Assert.Equal("0.015", lineas(Array.IndexOf(lineas, "Coeficiente de Manning (n)       ") + 1))
         Assert.Equal(t.Length, lineas.Count(Function(l) l.Contains(vbTab & vbTab)) - 1)
+        Dim cajas = {f.TextBox1, f.TextBox2, f.TextBox3, f.TextBox4, f.TextBox5, f.TextBox6, f.TextBox7, f.TextBox11}
+        Llenar(cajas, {"", "", "", "", "", "", "", ""})
+        Aceptar(f.OpenFileDialog1, archivo)
+        IO.File.Delete(archivo)
+        Assert.Equal({"3", "1.5", "0.001", "10", "0.015", "1", "2", "0"}, cajas.Select(Function(c) c.Text))
         f.Hide()
     End Sub
     <Theory>
