@@ -344,7 +344,7 @@ Partial Public Class Vertedores
     Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         ' StreamWriter creates the file, or overwrites it if it already exists.
         Dim wstream As New System.IO.StreamWriter(SaveFileDialog1.FileName)
-        ' Only the rectangular tab writes content. Any other tab leaves an empty file.
+        ' Each tab writes its own inputs and results.
         If TabControl2.SelectedTab Is TabPage5 Then
             wstream.Write("*******Vertedor Rectangular************" + vbCrLf)
             ' Each label is followed by its value on the next line. The loader below depends on
@@ -360,7 +360,39 @@ Partial Public Class Vertedores
             wstream.Write("Coeficiente de descarga (cd)      " + vbCrLf + CStr(mu) + vbCrLf)
             wstream.Write("Gasto (Q), m^3/s                  " + vbCrLf + CStr(Q) + vbCrLf)
         ElseIf TabControl2.SelectedTab Is TabPage6 Then
-
+            wstream.Write("*******Vertedor Triangular************" + vbCrLf)
+            wstream.Write("Carga del vertedor (h), m        " + vbCrLf + TextBox8.Text + vbCrLf)
+            wstream.Write("Altura del vertedor (w), m       " + vbCrLf + TextBox9.Text + vbCrLf)
+            wstream.Write("Ángulo del vertedor (θ), grados  " + vbCrLf + ComboBox1.Text + vbCrLf)
+            wstream.Write("**************Resultados**************" + vbCrLf)
+            wstream.Write("Coeficiente (C)                   " + vbCrLf + TextBox10.Text + vbCrLf)
+            wstream.Write("Gasto (Q), m³/s                   " + vbCrLf + TextBox11.Text + vbCrLf)
+        ElseIf TabControl2.SelectedTab Is TabPage7 Then
+            wstream.Write("*******Vertedor Trapecial************" + vbCrLf)
+            wstream.Write("Base del vertedor (b), m         " + vbCrLf + TextBox12.Text + vbCrLf)
+            wstream.Write("Base del canal (B), m            " + vbCrLf + TextBox13.Text + vbCrLf)
+            wstream.Write("Carga del vertedor (h), m        " + vbCrLf + TextBox14.Text + vbCrLf)
+            wstream.Write("Altura del vertedor (w), m       " + vbCrLf + TextBox15.Text + vbCrLf)
+            wstream.Write("Ángulo del vertedor (θ), grados  " + vbCrLf + ComboBox2.Text + vbCrLf)
+            wstream.Write("**************Resultados**************" + vbCrLf)
+            wstream.Write("Coef. de descarga (μ)             " + vbCrLf + TextBox16.Text + vbCrLf)
+            wstream.Write("Coeficiente (C)                   " + vbCrLf + TextBox17.Text + vbCrLf)
+            wstream.Write("Gasto (Q), m³/s                   " + vbCrLf + TextBox18.Text + vbCrLf)
+        ElseIf TabControl2.SelectedTab Is TabPage8 Then
+            wstream.Write("*******Vertedor Circular************" + vbCrLf)
+            wstream.Write("Diámetro (D), m                  " + vbCrLf + TextBox19.Text + vbCrLf)
+            wstream.Write("Carga del vertedor (h), m        " + vbCrLf + TextBox20.Text + vbCrLf)
+            wstream.Write("**************Resultados**************" + vbCrLf)
+            wstream.Write("Coeficiente (φ)                   " + vbCrLf + TextBox21.Text + vbCrLf)
+            wstream.Write("Coef. de descarga (μ)             " + vbCrLf + TextBox22.Text + vbCrLf)
+            wstream.Write("Gasto (Q), m³/s                   " + vbCrLf + TextBox23.Text + vbCrLf)
+        ElseIf TabControl2.SelectedTab Is TabPage9 Then
+            wstream.Write("*******Vertedor Proporcional************" + vbCrLf)
+            wstream.Write("Parámetro (a), m                 " + vbCrLf + TextBox24.Text + vbCrLf)
+            wstream.Write("Carga del vertedor (h), m        " + vbCrLf + TextBox25.Text + vbCrLf)
+            wstream.Write("**************Resultados**************" + vbCrLf)
+            wstream.Write("Coef. de descarga (μ)             " + vbCrLf + TextBox26.Text + vbCrLf)
+            wstream.Write("Gasto (Q), m³/s                   " + vbCrLf + TextBox27.Text + vbCrLf)
         End If
         wstream.Close()
     End Sub
@@ -386,7 +418,37 @@ Partial Public Class Vertedores
             TextBox5.Text = rstream.ReadLine
 
         ElseIf TabControl2.SelectedTab Is TabPage6 Then
-
+            rstream.ReadLine()
+            rstream.ReadLine()
+            TextBox8.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox9.Text = rstream.ReadLine
+            rstream.ReadLine()
+            ComboBox1.SelectedItem = rstream.ReadLine
+        ElseIf TabControl2.SelectedTab Is TabPage7 Then
+            rstream.ReadLine()
+            rstream.ReadLine()
+            TextBox12.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox13.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox14.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox15.Text = rstream.ReadLine
+            rstream.ReadLine()
+            ComboBox2.SelectedItem = rstream.ReadLine
+        ElseIf TabControl2.SelectedTab Is TabPage8 Then
+            rstream.ReadLine()
+            rstream.ReadLine()
+            TextBox19.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox20.Text = rstream.ReadLine
+        ElseIf TabControl2.SelectedTab Is TabPage9 Then
+            rstream.ReadLine()
+            rstream.ReadLine()
+            TextBox24.Text = rstream.ReadLine
+            rstream.ReadLine()
+            TextBox25.Text = rstream.ReadLine
         End If
 
         rstream.Close()

@@ -65,6 +65,25 @@ Public Class EstructurasTests
     End Sub
 
     <Fact>
+    Public Sub TrapezoidalWeirIsSavedAndReadBack()
+        Dim v = Ventanas.Vertedores
+        Vertedor(v.TabPage7)
+        v.ComboBox2.SelectedItem = "45"
+        v.TextBox12.Text = "0.8" : v.TextBox13.Text = "1.5" : v.TextBox14.Text = "0.25" : v.TextBox15.Text = "0.4"
+        v.Button3.PerformClick()
+        Dim archivo = IO.Path.GetTempFileName()
+        Aceptar(v.SaveFileDialog1, archivo)
+        Dim lineas = IO.File.ReadAllLines(archivo)
+        Assert.Equal("*******Vertedor Trapecial************", lineas(0))
+        Assert.Equal(v.TextBox18.Text, lineas.Last())
+        v.TextBox12.Text = "" : v.TextBox13.Text = "" : v.TextBox14.Text = "" : v.TextBox15.Text = "" : v.ComboBox2.SelectedItem = Nothing
+        Aceptar(v.OpenFileDialog1, archivo)
+        IO.File.Delete(archivo)
+        Assert.Equal({"0.8", "1.5", "0.25", "0.4", "45"}, {v.TextBox12.Text, v.TextBox13.Text, v.TextBox14.Text, v.TextBox15.Text, v.ComboBox2.Text})
+        v.Hide()
+    End Sub
+
+    <Fact>
     Public Sub OrificeAndGateInFreeAndDrownedDischarge()
         Dim w = Ventanas.Compuertas_y_orificios
         w.Show()
