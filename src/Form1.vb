@@ -142,8 +142,8 @@ Module FEV_trapecial
         i = 0
         k1 = 0
         k2 = 0
-        ' Later steps are Lv / 75 truncated: Lv = 300 gives 4.
-        cx = Int(Lv / Lv2)
+        ' Later steps are Lv / 75 truncated, at least 1 m: Lv = 300 gives 4, Lv = 50 gives 1.
+        cx = Math.Max(1, Int(Lv / Lv2))
         ' X2 and Y2 keep the start while Xo and Yo advance.
         X2 = Xo
         Y2 = Yo

@@ -1,10 +1,10 @@
 Public Class FevTests
-    ''' <summary>b = 2, k = 1, L = 100, n = 0.015, α = 1; returns the rows x, y, Q of the table.</summary>
-    Private Shared Function Calcular(q As String, Qi As String, S As String) As Double()()
+    ''' <summary>b = 2, k = 1, L = 100 unless given, n = 0.015, α = 1; returns the rows x, y, Q of the table.</summary>
+    Private Shared Function Calcular(q As String, Qi As String, S As String, Optional L As String = "100") As Double()()
         Dim f = Ventanas.FEV
         f.Show()
         Dim cajas = {f.TextBox1, f.TextBox2, f.TextBox3, f.TextBox4, f.TextBox5, f.TextBox6, f.TextBox7, f.TextBox8}
-        Dim valores = {"2", "1", "100", q, Qi, S, "0.015", "1"}
+        Dim valores = {"2", "1", L, q, Qi, S, "0.015", "1"}
         For i = 0 To 7
             cajas(i).Text = valores(i)
         Next
@@ -31,6 +31,15 @@ Public Class FevTests
         Assert.True(Ventanas.graficas.Visible)
         Ventanas.graficas.Hide()
         f.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub ChannelShorterThan75MetresRunsItsWholeLength()
+        Dim t = Calcular("0.05", "0", "0.05", "50")
+        Assert.Equal(0.0, t.First()(0))
+        Assert.Equal(50.0, t.Last()(0))
+        Ventanas.graficas.Hide()
+        Ventanas.FEV.Hide()
     End Sub
 
     <Theory>
