@@ -363,7 +363,7 @@ Partial Public Class FGV
 
         ElseIf TabControl1.SelectedTab Is TabPage4 Then
             texto.Write("***Flujo gradualmente variado****" & vbCrLf)
-            texto.Write("*********Datos_Parabola**********" & vbCrLf)
+            texto.Write("*********Datos_Herradura**********" & vbCrLf)
 
             texto.Write("Diámetro (D), m                  " & vbCrLf & TextBox37.Text & vbCrLf)
             texto.Write("Pendiente (S), m/m               " & vbCrLf & TextBox38.Text & vbCrLf)
