@@ -18,7 +18,7 @@ Module Circulo_DD_Py
         Sol = 1
 
         If y <= 0 Then
-            D = -2
+            DD_Py_Circulo = -2
         Else
             ' Steps of 0.001 from just above y up to about 51·y. The sign test is against D0,
             ' which stays fixed until a root is found.
@@ -66,8 +66,7 @@ Module Circulo_DD_Py
                 End If
             Next k
         End If
-        ' Returns the function-name variable, so y <= 0 or no root gives 0, never the -2 held in
-        ' D.
+        ' Returns the function-name variable: -2 for y <= 0, 0 when no root is found.
         Return DD_Py_Circulo
     End Function
 End Module

@@ -39,14 +39,16 @@ Partial Public Class FGV
             ' and for S < 0 it is NaN, so it is only used in the positive-slope branch.
             kn = Q * n / S ^ 0.5
 
+            ' With S <= 0 there is no normal depth; 0 keeps a previous run's yn from being used.
+            yn = 0
             If S = 0 Then
                 TextBox22.Text = "Infinito"
             ElseIf S < 0 Then
                 TextBox22.Text = "No existe"
             Else
 
-                ' The choice between the two normal-depth solvers is made on the current depth y,
-                ' at this fraction of D, not on yn.
+                ' The upper solver is tried when the current depth y is above this fraction of D;
+                ' when the discharge has no root there (-2), the lower one gives yn.
                 If y <= 0.938181216161 * D Then
 
                     yn = Circular_TN(D, kn)
@@ -55,14 +57,17 @@ Partial Public Class FGV
 
 
                     yn = Circular_sup_TN(D, kn)
+                    If yn = -2 Then yn = Circular_TN(D, kn)
                     TextBox22.Text = Math.Round(yn, 4)
 
                 End If
             End If
 
             ' Depths are compared after rounding to 4 decimals, so 1.23451 and 1.23449 both become
-            ' 1.2345 and count as critical.
-            If Math.Round(yn, 4) > Math.Round(yc, 4) Then
+            ' 1.2345 and count as critical. With no normal depth there is no regime.
+            If S <= 0 Then
+                Label24.Text = ""
+            ElseIf Math.Round(yn, 4) > Math.Round(yc, 4) Then
                 Label24.Text = "subcrítico"
 
             ElseIf Math.Round(yn, 4) < Math.Round(yc, 4) Then
@@ -115,8 +120,9 @@ Partial Public Class FGV
             PictureBox6.Image = ImageList1.Images.Item(flecha)
 
 
-            ' The x step grows with channel length. For example, L = 50 gives 0.01 and L = 250
-            ' gives 0.1.
+            ' The x step grows with this tab's channel length. For example, L = 50 gives 0.01 and
+            ' L = 250 gives 0.1.
+            L = Val(TextBox21.Text)
             If L <= 10 Then
                 pasox = 0.001
             ElseIf L <= 100 And L > 10 Then
@@ -196,6 +202,7 @@ Partial Public Class FGV
                 graficas.Show()
 
             End If
+            dibujo.Dispose()
 
         End If
 
@@ -343,6 +350,7 @@ Partial Public Class FGV
 
 
         kn = Q * n / S ^ 0.5
+        yn = 0
         If S = 0 Then
             TextBox35.Text = "Infinito"
         ElseIf S < 0 Then
@@ -370,7 +378,9 @@ Partial Public Class FGV
         Li = Val(TextBox33.Text)
 
 
-        If Math.Round(yn, 4) > Math.Round(yc, 4) Then
+        If S <= 0 Then
+            Label24.Text = ""
+        ElseIf Math.Round(yn, 4) > Math.Round(yc, 4) Then
             Label24.Text = "subcrítico"
 
         ElseIf Math.Round(yn, 4) < Math.Round(yc, 4) Then
@@ -418,6 +428,7 @@ Partial Public Class FGV
         PictureBox10.Image = ImageList1.Images.Item(flecha)
 
 
+        L = Val(TextBox34.Text)
         If L <= 10 Then
             pasox = 0.001
         ElseIf L <= 100 And L > 10 Then
@@ -489,6 +500,7 @@ Partial Public Class FGV
 
             graficas.Show()
         End If
+        dibujo.Dispose()
 
     End Sub
     'fin de la pestaña cuadrática

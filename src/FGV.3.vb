@@ -28,13 +28,15 @@ Partial Public Class FGV
                 y = Val(TextBox43.Text)
             End If
 
-            ' The depth threshold picks which normal-depth solver is used. It must match the same
-            ' test in Button4_Click, or the preview and the solve will disagree.
+            ' The depth threshold picks which normal-depth solver is tried first; with no root
+            ' there (-2) the lower one is used. It must match Button4_Click, or the preview and
+            ' the solve will disagree.
             If y <= 0.938181216161 * D Then
                 yn = Herradura_TN(D, kn)
                 TextBox46.Text = Math.Round(yn, 4)
             Else
                 yn = Herradura_sup_TN(D, kn)
+                If yn = -2 Then yn = Herradura_TN(D, kn)
                 TextBox46.Text = Math.Round(yn, 4)
             End If
         End If
@@ -51,8 +53,8 @@ Partial Public Class FGV
 
     Private Sub TextBox45_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox45.TextChanged
 
-        ' L follows every keystroke. The step size in Button4_Click is chosen from this value
-        ' before TextBox45 is read again.
+        ' L follows every keystroke; Button4_Click reads TextBox45 again before choosing the step
+        ' size, since the other tabs share L.
         L = Val(TextBox45.Text)
 
     End Sub
@@ -95,6 +97,8 @@ Partial Public Class FGV
             Li = Val(TextBox44.Text)
             kn = Q * n / S ^ 0.5
 
+            ' With S <= 0 there is no normal depth; 0 keeps a previous run's yn from being used.
+            yn = 0
             If S = 0 Then
                 TextBox46.Text = "Infinito"
             ElseIf S < 0 Then
@@ -106,6 +110,7 @@ Partial Public Class FGV
                 Else
 
                     yn = Herradura_sup_TN(D, kn)
+                    If yn = -2 Then yn = Herradura_TN(D, kn)
                     TextBox46.Text = Math.Round(yn, 4)
 
 
@@ -114,8 +119,11 @@ Partial Public Class FGV
             End If
 
             ' Both depths are compared at 4 decimals, so solver noise below 0.0001 m counts as
-            ' critical flow. tipo_perfil gets the same rounded values for consistency.
-            If Math.Round(yn, 4) > Math.Round(yc, 4) Then
+            ' critical flow. tipo_perfil gets the same rounded values for consistency. With no
+            ' normal depth there is no regime.
+            If S <= 0 Then
+                Label24.Text = ""
+            ElseIf Math.Round(yn, 4) > Math.Round(yc, 4) Then
                 Label24.Text = "subcrítico"
             ElseIf Math.Round(yn, 4) < Math.Round(yc, 4) Then
                 Label24.Text = "supercrítico"
@@ -159,6 +167,7 @@ Partial Public Class FGV
             PictureBox13.Image = ImageList1.Images(flecha)
 
             'VOY A PERMITIR QUE LA PASO Y SEA EL ADECUADO PARA QUE LA GRAFICA SEA BUENA. 10, 100 Y 1000 SON LA DISTANCIA MAXIMA EN X.
+            L = Val(TextBox45.Text)
             If L <= 10 Then
                 pasox = 0.001
             ElseIf L <= 100 And L > 10 Then
@@ -240,6 +249,7 @@ Partial Public Class FGV
                 graficas.Show()
 
             End If
+            dibujo.Dispose()
         End If
     End Sub
 

@@ -133,6 +133,9 @@ Partial Public Class FGV
         yc = Trapecial_TC(b, k, k, kc)
         TextBox9.Text = Math.Round(yc, 4)
         'Tirante normal 
+        ' With S <= 0 there is no normal depth; 0 keeps a previous run's yn out of the regime and
+        ' the boundary depth.
+        yn = 0
         If S = 0 Then
             TextBox10.Text = "Infinito"
         ElseIf S < 0 Then
@@ -154,7 +157,9 @@ Partial Public Class FGV
         Li = Val(TextBox11.Text)
 
         'Regimen
-        If Math.Round(yn, 4) > Math.Round(yc, 4) Then
+        If S <= 0 Then
+            Label24.Text = ""
+        ElseIf Math.Round(yn, 4) > Math.Round(yc, 4) Then
             Label24.Text = "subcrítico"
         ElseIf Math.Round(yn, 4) < Math.Round(yc, 4) Then
             Label24.Text = "supercrítico"
@@ -195,6 +200,7 @@ Partial Public Class FGV
         PictureBox3.Image = ImageList1.Images(flecha)
 
         'Pasos
+        L = Val(TextBox12.Text)
         If L <= 10 Then
             pasox = 0.001
         ElseIf L <= 100 And L > 10 Then
@@ -262,6 +268,7 @@ Partial Public Class FGV
             End If
             graficas.Show()
         End If
+        dibujo.Dispose()
     End Sub
 
     Private Sub TextBox13_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox13.TextChanged

@@ -28,8 +28,9 @@ Module FGV_dy_circular_Rk
         Dim p3 As Double
         Dim p4 As Double
 
-        ' Stops once the remaining gap is within one step, at the diameter D, or after 100 steps.
-        Do While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > Math.Abs(0.000001) And y1 < D And j < 100
+        ' Stops once the remaining gap is within one step, before a step passes the diameter D,
+        ' or after 100 steps.
+        Do While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > Math.Abs(0.000001) And y1 + h <= D And j < 100
             A = Circulo_A_dy.A_Dy_circulo(D, y1)
             P = Circulo_P_Dy.P_Dy_Circulo(D, y1)
             T = Circulo_T_Dy.T_Dy_Circulo(D, y1)

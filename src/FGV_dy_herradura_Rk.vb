@@ -4,7 +4,7 @@ Module FGV_dy_herradura_Rk
 
     ''' <summary>
     ''' Steps depth by h and integrates distance with RK4, using dx/dy = (1 - F^2)cos(theta)/(S -
-    ''' Sf). It stops within h of yf, within 1e-5 of yf, or once y1 reaches D. Each step adds a row
+    ''' Sf). It stops within h of yf, within 1e-5 of yf, or before a step passes D. Each step adds a row
     ''' to DataGridView4, and the final point goes to DataGridView1.
     ''' </summary>
     Public Function FGV_dy_Herradura(ByVal Q As Double, ByVal S As Double, ByVal n As Double, ByVal D As Double, ByVal yf As Double, ByVal y1 As Double, ByVal Li As Double, ByVal h As Double, ByVal alpha As Double, ByVal theta As Double, ByVal perf As String, ByVal dibujo As System.Drawing.Graphics, ByVal xce As Integer, ByVal yce As Integer) As Double()
@@ -17,7 +17,7 @@ Module FGV_dy_herradura_Rk
         C = 0
         Dim k1, k2, k3, k4, A1, P, T1, rh, Sf, Fr As Double
         Dim X1 As Double = 0
-        While (Math.Abs(y1 - yf) > Abs(h) And Math.Abs(y1 - yf) > Abs(0.00001) And y1 < D)
+        While (Math.Abs(y1 - yf) > Abs(h) And Math.Abs(y1 - yf) > Abs(0.00001) And y1 + h <= D)
             A1 = A_Dy_herradura(D, y1) : P = P_Dy_herradura(D, y1) : T1 = T_Dy_herradura(D, y1)
             rh = A1 / P : Fr = Q / A1 : F = Froude(A1, g, Fr, alpha, theta, T1)
             ' Fr holds the velocity Q/A here, so this is the Manning friction slope (n V /

@@ -204,6 +204,7 @@ Module FEV_trapecial
                     xa(k1) = Xo
                     ya(k1) = Yo
                     qa(k1) = Qm
+                    dx = cx
 
                 Else
                     ' hf and hf2 are recomputed from dy and dy2 at the loop top, so only the
@@ -214,9 +215,8 @@ Module FEV_trapecial
                     hf2 = hf3
                 End If
 
-                ' Runs after every pass, accepted or not, so retries also use cx; the last step is
+                ' A retry keeps its dx; after an accepted step dx is cx, and the last step is
                 ' shortened to land on Lv.
-                dx = cx
                 If Xo + dx > Lv Then
                     dx = Lv - Xo
                 End If
@@ -278,6 +278,7 @@ Module FEV_trapecial
                     aa(k2) = X2
                     dd(k2) = Y2
                     rr(k2) = Qm2
+                    dx = -cx
 
                 Else
                     dy = dy2
@@ -286,7 +287,6 @@ Module FEV_trapecial
                     hf2 = hf3
                 End If
 
-                dx = -cx
                 If X2 + dx < 0 Then
                     dx = -X2
                 End If
@@ -305,11 +305,18 @@ Module FEV_trapecial
         ReDim Preserve xa(k1)
         ReDim Preserve ya(k1)
         ReDim Preserve qa(k1)
+        ' With no upstream stretch the start is only in xa(0), ya(0), qa(0).
+        If k2 = 0 Then
+            aa(0) = xa(0)
+            dd(0) = ya(0)
+            rr(0) = qa(0)
+        End If
 
         'Ordenamiento
         '''Descendente
         k3 = k2
-        ' Appends downstream points after the k3 upstream ones; xa(0), the start, is not copied.
+        ' Appends downstream points after the start and the k3 upstream ones; xa(0), the start,
+        ' is already aa(0).
         For j = 1 To k1
 
             k2 = k2 + 1
@@ -330,17 +337,17 @@ Module FEV_trapecial
         ReDim Preserve qa(k3)
 
         '''Creciente
-        For tx = 1 To k3
+        For tx = 0 To k3
             xa(tx) = aa(tx)
             ya(tx) = dd(tx)
             qa(tx) = rr(tx)
 
         Next
 
-        j = 0
-        ' Upstream points were stored with decreasing x; reversing puts indexes 1 to k3 in
-        ' increasing x.
-        For tx = k3 To 1 Step -1
+        j = -1
+        ' The start and the upstream points were stored with decreasing x; reversing puts indexes
+        ' 0 to k3 in increasing x, the start last.
+        For tx = k3 To 0 Step -1
 
             j = j + 1
             aa(j) = xa(tx)
@@ -349,15 +356,14 @@ Module FEV_trapecial
 
         Next
 
-        ' Index 0 is never listed; rounding affects the grid only.
-        For j = 1 To k2
+        ' Rounding affects the grid only.
+        For j = 0 To k2
             If (aa(j)) >= 0 Then
                 FEV.DataGridView1.Rows.Add(Math.Round(aa(j), 4), Math.Round(dd(j), 4), Math.Round(rr(j), 4))
             End If
         Next
 
-        ' Returned depths are unrounded and include dd(0): the start depth, or 0 when the upstream
-        ' stretch was skipped.
+        ' Returned depths are unrounded, in the same increasing-x order.
         Return dd
 
     End Function

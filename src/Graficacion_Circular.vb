@@ -161,8 +161,8 @@ Module Graficacion_Circular
             If Yb <> 0 Then
                 ' Overwrites Ece with the energy at Yb, so the dashed lines must be drawn before
                 ' this step. The red line spans depths Ya to Yb at that energy.
-                Ece = Math.Round(Energia_Esp(A_Dy_circulo(D, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
-                Ece = Ece * M
+                Yat2 = Math.Round(Energia_Esp(A_Dy_circulo(D, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
+                Ece = Yat2 * M
                 Yap = Ya * M
                 Ybp = Yb * M
                 dibujo.DrawLine(System.Drawing.Pens.Red, Ece, -Yap, Ece, -Ybp)
@@ -170,9 +170,9 @@ Module Graficacion_Circular
 
             'graduación del eje x
             etiq = 0 'etiqueta inicial de eje X
-            ' px is Integer, so the step M/cos θ is rounded to whole pixels. Labels count 0, 1, 2
-            ' whatever the step.
-            For px = 0 To xc Step M / Math.Cos(theta)
+            ' px is Integer, so the step M, one energy unit like the curve's, is rounded to whole
+            ' pixels. Labels count 0, 1, 2.
+            For px = 0 To xc Step M
                 dibujo.DrawLine(System.Drawing.Pens.Blue, px, 0, px, -5)    'muescas en X
                 dibujo.DrawString(etiq, letra, System.Drawing.Brushes.Black, px - 5, -18) 'valores en X
                 etiq = CStr(CDbl(etiq) + 1) 'incrementa etiqueta
@@ -190,6 +190,7 @@ Module Graficacion_Circular
 
         End If
 
+        Lapiz_Curva.Dispose() : letra.Dispose()
         ' Returns the same object with the yce translation still applied.
         Return dibujo
 

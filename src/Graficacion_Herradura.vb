@@ -87,8 +87,8 @@ Module Graficacion_Herradura
         ' Yb = 0 means there is no alternate depth. Otherwise a vertical line joins Ya and Yb at
         ' the energy of Yb.
         If Yb <> 0 Then
-            E0 = Math.Round(Energia_especifica.Energia_Esp(herradura_A_Dy.A_Dy_herradura(D, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
-            E0 = E0 * No_grax_ti
+            E1 = Math.Round(Energia_especifica.Energia_Esp(herradura_A_Dy.A_Dy_herradura(D, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
+            E0 = E1 * No_grax_ti
             YA1 = Ya * No_grax_ti
             YB1 = Yb * No_grax_ti
             dibujo.DrawLine(Pens.Red, E0, -YA1, E0, -YB1)
@@ -98,7 +98,7 @@ Module Graficacion_Herradura
         RutaB = 0
         ' index is Integer, so the tick step is rounded to whole pixels. The labels count energy
         ' units.
-        For index = 0 To xc Step (No_grax_ti / Math.Cos(theta))
+        For index = 0 To xc Step No_grax_ti
             dibujo.DrawLine(Pens.Blue, index, 0, index, -5)
             dibujo.DrawString(RutaB, Fuente, Brushes.Black, index - 5, -18)
             RutaB = RutaB + 1
@@ -111,6 +111,7 @@ Module Graficacion_Herradura
             RutaB = RutaB + 1
         Next
 
+        Lapiz.Dispose() : Fuente.Dispose()
         Return dibujo
     End Function
 End Module

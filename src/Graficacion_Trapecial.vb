@@ -86,8 +86,8 @@ Module Graficacion_Trapecial
         ' Yb = 0 means there is no alternate depth. Otherwise a vertical line joins Ya and Yb at
         ' the energy of Yb.
         If Yb <> 0 Then
-            E0 = Math.Round(Energia_especifica.Energia_Esp(Trapecio_A_byk.A_byk_trapecio(b, k, k1, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
-            E0 = E0 * No_grax_ti
+            E1 = Math.Round(Energia_especifica.Energia_Esp(Trapecio_A_byk.A_byk_trapecio(b, k, k1, Yb), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
+            E0 = E1 * No_grax_ti
             YA1 = Ya * No_grax_ti
             YB1 = Yb * No_grax_ti
             dibujo.DrawLine(Pens.Red, E0, -YA1, E0, -YB1)
@@ -97,7 +97,7 @@ Module Graficacion_Trapecial
         No_grax_ti = No_grax_ti
         RutaB = 0
         ' index is Integer, so the tick step is rounded to whole pixels.
-        For index = 0 To xc Step (No_grax_ti / Math.Cos(theta))
+        For index = 0 To xc Step No_grax_ti
             dibujo.DrawLine(Pens.Blue, index, 0, index, -5)
             dibujo.DrawString(RutaB, Fuente, Brushes.Black, index - 5, -18)
             RutaB = RutaB + 1
@@ -110,6 +110,7 @@ Module Graficacion_Trapecial
             RutaB = RutaB + 1
         Next
 
+        Lapiz.Dispose() : Fuente.Dispose()
         Return dibujo
     End Function
 

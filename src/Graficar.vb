@@ -35,7 +35,8 @@ Module Graficar
         Dim L1 As Double = Abs(xma - xmi)
         Dim L2 As Double = Abs(yma - ymi)
 
-        Dim esca, esca2, p As Integer
+        Dim esca, esca2 As Double
+        Dim p As Integer
         Dim Xc(), Yc() As Integer
         Dim H As Double
         Dim H1 As Integer
@@ -64,9 +65,8 @@ Module Graficar
         ' Negative because screen y grows downward. It fits the span from yma to the bed into the
         ' lower third, less 30 px.
         esca2 = -(Abs(yce - 2 * yce / 3 - 30) / (Abs(yma - H)))
-        ' Whole pixels per unit length; for example, width 620 with L1 = 150 gives 4. When L1
-        ' exceeds the width this rounds to 0, and the branch below divides by units per pixel
-        ' instead.
+        ' Pixels per unit length; for example, width 620 with L1 = 150 gives 4. Both scales are
+        ' Double, so the profile spans the width less 20 px and the lower third less 30 px.
         esca = Abs(xce - 20) / L1
         H1 = esca * L1 / 10
 
@@ -81,7 +81,7 @@ Module Graficar
         Else
             If esca = 0 Then
                 esca = L1 / Abs(xce - 20)
-                H1 = L1 / 10 / esca2
+                H1 = L1 / 10 / esca
                 Xc(0) = X(0) / esca
                 Yc(0) = esca2 * Y(0)
                 For i = 1 To nx
@@ -96,6 +96,7 @@ Module Graficar
         p = H * esca2
 
         dibujo.DrawLine(lapiz2, Xc(0), 0, Xc(nx), p)
+        lapiz.Dispose() : lapiz2.Dispose() : fuente.Dispose()
 
         Return dibujo
     End Function

@@ -285,6 +285,8 @@ Module herradura_DD_Py
                     Dm = (rin + rs) / 2
                     f1 = P_Dy_herradura(rs, y) - P
                     f2 = P_Dy_herradura(Dm, y) - P
+                    ' Each bracket gets its own 99 halvings, since the second root is the one kept.
+                    cont1 = 1
                     Do While Math.Abs(f2) >= dif1 And cont1 < cont2
                         cont1 = cont1 + 1
                         If f2 * f1 > 0 Then
@@ -338,6 +340,7 @@ Module herradura_DD_Ry
                     Dm = (rin + rs) / 2
                     f1 = (A_Dy_herradura(rs, y) / P_Dy_herradura(rs, y)) - R
                     f2 = (A_Dy_herradura(Dm, y) / P_Dy_herradura(Dm, y)) - R
+                    cont1 = 1
                     Do While Math.Abs(f2) >= dif1 And cont1 < cont2
                         cont1 = cont1 + 1
                         If f2 * f1 > 0 Then

@@ -22,6 +22,35 @@ Public Class Manning
     Private Sub ComboBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Pressing Enter on this tab now runs Aceptar for the tabulated value.
         Me.AcceptButton = Button1
+        ' "Cemento pulido" and "Cemento mortero" also appear in the closed-conduit list. The
+        ' lined-channel entries are removed first, so that removal cannot take the copies the
+        ' closed-conduit block adds next.
+        If ComboBox1.Text <> "Canales revestidos o desarmables" Then
+            ComboBox2.Items.Remove("Acero sin pintar")
+            ComboBox2.Items.Remove("Acero pintado")
+            ComboBox2.Items.Remove("Acero corrugado")
+            ComboBox2.Items.Remove("Cemento pulido")
+            ComboBox2.Items.Remove("Cemento mortero")
+            ComboBox2.Items.Remove("Madera cepillada")
+            ComboBox2.Items.Remove("Madera sin cepillar")
+            ComboBox2.Items.Remove("Concreto, terminado llana metálica")
+            ComboBox2.Items.Remove("Concreto, terminado llana madera")
+            ComboBox2.Items.Remove("Concreto pulido, con grava en el fondo")
+            ComboBox2.Items.Remove("Concreto Lanzado")
+            ComboBox2.Items.Remove("Concreto sobre roca")
+            ComboBox2.Items.Remove("Fondo de concreto, lados de piedra labrada")
+            ComboBox2.Items.Remove("Fondo de concreto, lados de mampostería de piedra")
+            ComboBox2.Items.Remove("Fondo de concreto, lados de piedra suelta")
+            ComboBox2.Items.Remove("Fondo de gravas, lados de concreto encofrado")
+            ComboBox2.Items.Remove("Fondo de gravas, lados de piedra")
+            ComboBox2.Items.Remove("Ladrillo, Barnizado")
+            ComboBox2.Items.Remove("Mampostería, piedra cementada")
+            ComboBox2.Items.Remove("Mampostería, piedra suelta")
+            ComboBox2.Items.Remove("Bloques de piedra labrados")
+            ComboBox2.Items.Remove("Asfalto liso")
+            ComboBox2.Items.Remove("Asfalto rugoso")
+            ComboBox2.Items.Remove("Revestimiento vegetal")
+        End If
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" Then
             ComboBox2.Items.Add("Latón")
             ComboBox2.Items.Add("Acero")
@@ -60,9 +89,6 @@ Public Class Manning
             ComboBox2.Items.Remove("Mampostería de ladrillo")
             ComboBox2.Items.Remove("Mampostería de piedra")
         End If
-        ' "Cemento pulido" and "Cemento mortero" also appear in the closed-conduit list. Add and
-        ' Remove calls for one category also act on entries with the same text from the other, so
-        ' the order of these blocks decides which copies remain.
         If ComboBox1.Text = "Canales revestidos o desarmables" Then
             ComboBox2.Items.Add("Acero sin pintar")
             ComboBox2.Items.Add("Acero pintado")
@@ -88,32 +114,6 @@ Public Class Manning
             ComboBox2.Items.Add("Asfalto liso")
             ComboBox2.Items.Add("Asfalto rugoso")
             ComboBox2.Items.Add("Revestimiento vegetal")
-        End If
-        If ComboBox1.Text <> "Canales revestidos o desarmables" Then
-            ComboBox2.Items.Remove("Acero sin pintar")
-            ComboBox2.Items.Remove("Acero pintado")
-            ComboBox2.Items.Remove("Acero corrugado")
-            ComboBox2.Items.Remove("Cemento pulido")
-            ComboBox2.Items.Remove("Cemento mortero")
-            ComboBox2.Items.Remove("Madera cepillada")
-            ComboBox2.Items.Remove("Madera sin cepillar")
-            ComboBox2.Items.Remove("Concreto, terminado llana metálica")
-            ComboBox2.Items.Remove("Concreto, terminado llana madera")
-            ComboBox2.Items.Remove("Concreto pulido, con grava en el fondo")
-            ComboBox2.Items.Remove("Concreto Lanzado")
-            ComboBox2.Items.Remove("Concreto sobre roca")
-            ComboBox2.Items.Remove("Fondo de concreto, lados de piedra labrada")
-            ComboBox2.Items.Remove("Fondo de concreto, lados de mampostería de piedra")
-            ComboBox2.Items.Remove("Fondo de concreto, lados de piedra suelta")
-            ComboBox2.Items.Remove("Fondo de gravas, lados de concreto encofrado")
-            ComboBox2.Items.Remove("Fondo de gravas, lados de piedra")
-            ComboBox2.Items.Remove("Ladrillo, Barnizado")
-            ComboBox2.Items.Remove("Mampostería, piedra cementada")
-            ComboBox2.Items.Remove("Mampostería, piedra suelta")
-            ComboBox2.Items.Remove("Bloques de piedra labrados")
-            ComboBox2.Items.Remove("Asfalto liso")
-            ComboBox2.Items.Remove("Asfalto rugoso")
-            ComboBox2.Items.Remove("Revestimiento vegetal")
         End If
         ' The text "Excavado o dragrado" must stay spelled exactly as in the designer list and in
         ' the lookup handler, or this category never matches.
@@ -243,7 +243,7 @@ Public Class Manning
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Latón" Then
             ' The numeric literal is turned into text implicitly with the current culture's
             ' format. That text is exactly what Aceptar copies to the other forms.
-            TextBox1.Text = 0.01
+            TextBox1.Text = "0.01"
             ' Pictures are taken by position in ImageList1, so index 3 is the entry keyed "M-3
             ' metal tuberia.jpg". Inserting or reordering images in the designer shifts every
             ' index used in this handler.
@@ -252,34 +252,34 @@ Public Class Manning
 
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Acero" Then
-            TextBox1.Text = 0.012
+            TextBox1.Text = "0.012"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Hierro fundido" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Hierro forjado" Then
-            TextBox1.Text = 0.014
+            TextBox1.Text = "0.014"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Metal corrugado" Then
 
-            TextBox1.Text = 0.019
+            TextBox1.Text = "0.019"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Lucita" Then
-            TextBox1.Text = 0.009
+            TextBox1.Text = "0.009"
             PictureBox1.Image = ImageList1.Images.Item(20)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Vidrio" Then
-            TextBox1.Text = 0.01
+            TextBox1.Text = "0.01"
             PictureBox1.Image = ImageList1.Images.Item(7)
         End If
 
@@ -287,170 +287,170 @@ Public Class Manning
         ' "Cemento pulido", n is 0.011 both times, but closed conduits show image 6 and lined
         ' channels image 9. This is why every test checks the category as well.
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Cemento pulido" Then
-            TextBox1.Text = 0.011
+            TextBox1.Text = "0.011"
             PictureBox1.Image = ImageList1.Images.Item(6)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Cemento mortero" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(6)
         End If
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Concreto alcantarillado" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(6)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Concreto bien terminado" Then
-            TextBox1.Text = 0.012
+            TextBox1.Text = "0.012"
             PictureBox1.Image = ImageList1.Images.Item(6)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Concreto sin pulir" Then
-            TextBox1.Text = 0.014
+            TextBox1.Text = "0.014"
             PictureBox1.Image = ImageList1.Images.Item(6)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Madera" Then
-            TextBox1.Text = 0.017
+            TextBox1.Text = "0.017"
             PictureBox1.Image = ImageList1.Images.Item(4)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Arcilla" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(8)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Mampostería de ladrillo" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(11)
         End If
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Mampostería de piedra" Then
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(11)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Acero sin pintar" Then
-            TextBox1.Text = 0.012
+            TextBox1.Text = "0.012"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Acero pintado" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Acero corrugado" Then
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(3)
         End If
 
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Cemento pulido" Then
-            TextBox1.Text = 0.011
+            TextBox1.Text = "0.011"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Cemento mortero" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Madera cepillada" Then
-            TextBox1.Text = 0.012
+            TextBox1.Text = "0.012"
             PictureBox1.Image = ImageList1.Images.Item(4)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Madera sin cepillar" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(4)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Concreto, terminado llana metálica" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Concreto, terminado llana madera" Then
-            TextBox1.Text = 0.015
+            TextBox1.Text = "0.015"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Concreto pulido, con grava en el fondo" Then
-            TextBox1.Text = 0.017
+            TextBox1.Text = "0.017"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Concreto Lanzado" Then
-            TextBox1.Text = 0.019
+            TextBox1.Text = "0.019"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Concreto sobre roca" Then
-            TextBox1.Text = 0.022
+            TextBox1.Text = "0.022"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Fondo de concreto, lados de piedra labrada" Then
-            TextBox1.Text = 0.017
+            TextBox1.Text = "0.017"
             PictureBox1.Image = ImageList1.Images.Item(10)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Fondo de concreto, lados de mampostería de piedra" Then
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(10)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Fondo de concreto, lados de piedra suelta" Then
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(10)
         End If
 
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Fondo de gravas, lados de concreto encofrado" Then
-            TextBox1.Text = 0.02
+            TextBox1.Text = "0.02"
             PictureBox1.Image = ImageList1.Images.Item(9)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Fondo de gravas, lados de piedra" Then
-            TextBox1.Text = 0.023
+            TextBox1.Text = "0.023"
             PictureBox1.Image = ImageList1.Images.Item(10)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Ladrillo, Barnizado" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(12)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Mampostería, piedra cementada" Then
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(11)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Mampostería, piedra suelta" Then
-            TextBox1.Text = 0.032
+            TextBox1.Text = "0.032"
             PictureBox1.Image = ImageList1.Images.Item(11)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Bloques de piedra labrados" Then
-            TextBox1.Text = 0.015
+            TextBox1.Text = "0.015"
             PictureBox1.Image = ImageList1.Images.Item(11)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Asfalto liso" Then
-            TextBox1.Text = 0.013
+            TextBox1.Text = "0.013"
             PictureBox1.Image = ImageList1.Images.Item(13)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Asfalto rugoso" Then
-            TextBox1.Text = 0.016
+            TextBox1.Text = "0.016"
             PictureBox1.Image = ImageList1.Images.Item(13)
         End If
 
         If ComboBox1.Text = "Canales revestidos o desarmables" And ComboBox2.Text = "Revestimiento vegetal" Then
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(14)
 
             '''////////////////////excavado o dregado///////////'''
@@ -461,118 +461,118 @@ Public Class Manning
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, recto, limpio recién terminado" Then
 
-            TextBox1.Text = 0.018
+            TextBox1.Text = "0.018"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, recto, limpio, expuesto a la intemperie" Then
 
-            TextBox1.Text = 0.022
+            TextBox1.Text = "0.022"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, recto, limpio, con grava, uniforme" Then
 
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, recto, pasto corto, y algunas malezas" Then
 
-            TextBox1.Text = 0.027
+            TextBox1.Text = "0.027"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, sin vegetación" Then
 
-            TextBox1.Text = 0.025
+            TextBox1.Text = "0.025"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, pastos y algunas malezas" Then
 
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, maleza densa" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, fondo tierra, lados piedra" Then
 
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, fondo pedregoso y bancas maleza" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "En tierra, serpenteante y lento, fondo cantos rodados, lados limpios" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Excavado, sin vegetación" Then
 
-            TextBox1.Text = 0.028
+            TextBox1.Text = "0.028"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Excavado, matorrales ligeros" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(1)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Cortes en roca, lisos y uniformes" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(2)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Cortes en roca, afilados e irregulares" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(2)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Sin mantenimiento, malezas, densas" Then
 
-            TextBox1.Text = 0.08
+            TextBox1.Text = "0.08"
             PictureBox1.Image = ImageList1.Images.Item(2)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Sin mantenimiento, fondo limpio, lados con matorrales" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(2)
         End If
 
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Sin mantenimiento, igual, nivel máximo de flujo" Then
 
-            TextBox1.Text = 0.07
+            TextBox1.Text = "0.07"
             PictureBox1.Image = ImageList1.Images.Item(2)
         End If
 
         If ComboBox1.Text = "Excavado o dragrado" And ComboBox2.Text = "Sin mantenimiento, matorrales densos, nivel alto" Then
 
-            TextBox1.Text = 0.1
+            TextBox1.Text = "0.1"
             PictureBox1.Image = ImageList1.Images.Item(2)
 
         End If
@@ -581,70 +581,70 @@ Public Class Manning
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, recto, máximo nivel, sin montículos " Then
 
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, recto, máximo nivel, con piedras y maleza" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, serpenteante, algunos pozos y banco de arena" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, serpenteante, algunos matorrales y piedras" Then
 
-            TextBox1.Text = 0.045
+            TextBox1.Text = "0.045"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, serpenteante, niveles bajos" Then
 
-            TextBox1.Text = 0.048
+            TextBox1.Text = "0.048"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, limpio, serpenteante, algunos matorrales y muchas piedras" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, tramos lentos con malezas y pozos profundos" Then
 
-            TextBox1.Text = 0.07
+            TextBox1.Text = "0.07"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, tramos con mucha maleza, pozos profundos" Then
 
-            TextBox1.Text = 0.1
+            TextBox1.Text = "0.1"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "En planicies, canales de crecientes con muchos árboles con matorrales" Then
 
-            TextBox1.Text = 0.1
+            TextBox1.Text = "0.1"
             PictureBox1.Image = ImageList1.Images.Item(15)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "Corrientes montañosas, sin vegetación, fondo: gravas y algunas rocas" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(16)
         End If
 
         If ComboBox1.Text = "Cauces naturales, con ancho menor a 30 metros" And ComboBox2.Text = "Corrientes montañosas, sin vegetación, fondo: cantos rodados y rocas grandes" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(16)
         End If
 
@@ -652,95 +652,95 @@ Public Class Manning
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Pastizales, sin matorrales, pastos corto" Then
 
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Pastizales, sin matorrales, pastos alto" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Áreas cultivadas, sin cultivo" Then
 
-            TextBox1.Text = 0.03
+            TextBox1.Text = "0.03"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Áreas cultivadas, cultivos en línea maduros" Then
 
-            TextBox1.Text = 0.035
+            TextBox1.Text = "0.035"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Áreas cultivadas, campos de cultivos maduros" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Matorrales, dispersos, mucha maleza" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Matorrales, dispersos, arboles, en invierno" Then
 
-            TextBox1.Text = 0.05
+            TextBox1.Text = "0.05"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Matorrales, dispersos, arboles, en verano" Then
 
-            TextBox1.Text = 0.06
+            TextBox1.Text = "0.06"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Matorrales, medios a densos, invierno" Then
 
-            TextBox1.Text = 0.07
+            TextBox1.Text = "0.07"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Matorrales, medios a densos, verano" Then
 
-            TextBox1.Text = 0.1
+            TextBox1.Text = "0.1"
             PictureBox1.Image = ImageList1.Images.Item(17)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Arboles, sauces denso, rectos, verano" Then
 
-            TextBox1.Text = 0.15
+            TextBox1.Text = "0.15"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Arboles, terreno limpio, con troncos sin retoños" Then
 
-            TextBox1.Text = 0.04
+            TextBox1.Text = "0.04"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Arboles, terreno limpio, con troncos y muchos retoños" Then
 
-            TextBox1.Text = 0.06
+            TextBox1.Text = "0.06"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Arboles, densos, troncos caídos, nivel bajo" Then
 
-            TextBox1.Text = 0.1
+            TextBox1.Text = "0.1"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
         If ComboBox1.Text = "Cauces naturales, planicies de inundación" And ComboBox2.Text = "Arboles, densos, troncos caídos, nivel alto" Then
 
-            TextBox1.Text = 0.12
+            TextBox1.Text = "0.12"
             PictureBox1.Image = ImageList1.Images.Item(18)
         End If
 
@@ -748,14 +748,14 @@ Public Class Manning
 
         If ComboBox1.Text = "Cauces naturales, con ancho mayor a 30 metros" And ComboBox2.Text = "Sección rectangular, sin cantos rodados, ni matorrales" Then
 
-            TextBox1.Text = 0.043
+            TextBox1.Text = "0.043"
             PictureBox1.Image = ImageList1.Images.Item(19)
         End If
 
 
         If ComboBox1.Text = "Cauces naturales, con ancho mayor a 30 metros" And ComboBox2.Text = "Sección irregular y rugosa" Then
 
-            TextBox1.Text = 0.068
+            TextBox1.Text = "0.068"
             PictureBox1.Image = ImageList1.Images.Item(19)
         End If
 
@@ -874,16 +874,16 @@ Public Class Manning
         ' Base n0 for the channel material. The tooltip on TextBox3 invites typing a known n here
         ' instead.
         If ComboBox4.Text = "En tierra" Then
-            TextBox3.Text = 0.02
+            TextBox3.Text = "0.02"
         End If
         If ComboBox4.Text = "Cortados en roca" Then
-            TextBox3.Text = 0.025
+            TextBox3.Text = "0.025"
         End If
         If ComboBox4.Text = "En grava fina" Then
-            TextBox3.Text = 0.024
+            TextBox3.Text = "0.024"
         End If
         If ComboBox4.Text = "En grava gruesa" Then
-            TextBox3.Text = 0.028
+            TextBox3.Text = "0.028"
         End If
 
         ' Enter runs Calcular once the base material is picked.
@@ -901,16 +901,16 @@ Public Class Manning
     ''' </summary>
     Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox5.SelectedIndexChanged
         If ComboBox5.Text = "Fronteras lisas (los mejores materiales)" Then
-            TextBox4.Text = 0
+            TextBox4.Text = "0"
         End If
         If ComboBox5.Text = "Irregularidades menores (Canal bien excavado o dragado)" Then
-            TextBox4.Text = 0.005
+            TextBox4.Text = "0.005"
         End If
         If ComboBox5.Text = "Irregularidades moderadas (Canal mal excavado o dragado)" Then
-            TextBox4.Text = 0.01
+            TextBox4.Text = "0.01"
         End If
         If ComboBox5.Text = "Muy irregular (Salientes o entrantes continuas)" Then
-            TextBox4.Text = 0.02
+            TextBox4.Text = "0.02"
         End If
     End Sub
 
@@ -923,13 +923,13 @@ Public Class Manning
     ''' </summary>
     Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox6.SelectedIndexChanged
         If ComboBox6.Text = "Graduales" Then
-            TextBox5.Text = 0
+            TextBox5.Text = "0"
         End If
         If ComboBox6.Text = "Secciones grandes y pequeñas alternadas ocasionalmente" Then
-            TextBox5.Text = 0.005
+            TextBox5.Text = "0.005"
         End If
         If ComboBox6.Text = "Secciones grandes y pequeñas alternadas frecuentemente" Then
-            TextBox5.Text = 0.012
+            TextBox5.Text = "0.012"
         End If
     End Sub
 
@@ -942,16 +942,16 @@ Public Class Manning
     ''' </summary>
     Private Sub ComboBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged
         If ComboBox7.Text = "Sin obstrucción" Then
-            TextBox6.Text = 0
+            TextBox6.Text = "0"
         End If
         If ComboBox7.Text = "Menores" Then
-            TextBox6.Text = 0.012
+            TextBox6.Text = "0.012"
         End If
         If ComboBox7.Text = "Apreciables" Then
-            TextBox6.Text = 0.03
+            TextBox6.Text = "0.03"
         End If
         If ComboBox7.Text = "Severas" Then
-            TextBox6.Text = 0.06
+            TextBox6.Text = "0.06"
         End If
     End Sub
 
@@ -964,16 +964,16 @@ Public Class Manning
     ''' </summary>
     Private Sub ComboBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox8.SelectedIndexChanged
         If ComboBox8.Text = "Poca densidad (márgenes cubiertas de pasto o hierbas)" Then
-            TextBox7.Text = 0.0075
+            TextBox7.Text = "0.0075"
         End If
         If ComboBox8.Text = "Moderada (vegetación de 2 a 3 veces menor que el alto del tirante)" Then
-            TextBox7.Text = 0.0175
+            TextBox7.Text = "0.0175"
         End If
         If ComboBox8.Text = "Densa (vegetación de mismo alto que el tirante)" Then
-            TextBox7.Text = 0.0375
+            TextBox7.Text = "0.0375"
         End If
         If ComboBox8.Text = "Muy densa (vegetación del doble de alto que el tirante)" Then
-            TextBox7.Text = 0.075
+            TextBox7.Text = "0.075"
         End If
     End Sub
 
@@ -988,13 +988,13 @@ Public Class Manning
     ''' </summary>
     Private Sub ComboBox9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox9.SelectedIndexChanged
         If ComboBox9.Text = "Menor, si    s < 1.2" Then
-            TextBox8.Text = 1
+            TextBox8.Text = "1"
         End If
         If ComboBox9.Text = "Apreciable, si  1.2<= s <1.5" Then
-            TextBox8.Text = 1.15
+            TextBox8.Text = "1.15"
         End If
         If ComboBox9.Text = "Severo, si    s >=1.5" Then
-            TextBox8.Text = 1.3
+            TextBox8.Text = "1.3"
         End If
     End Sub
 

@@ -34,6 +34,7 @@ Module Trapecio_KK_Rby
 
                     Xr = 2 * y * R * ((Y2) ^ 2 + 1) ^ 0.5 - Y2 * y ^ 2 + b * (R - y)
                     Df = 2 * y * R * ((Ym) ^ 2 + 1) ^ 0.5 - Ym * y ^ 2 + b * (R - y)
+                    intentos = 1 ' cada raíz tiene sus propios intentos
                     While Abs(Df) >= 0.0000000000001 And intentos < a 'se cicla mientras Abs(Df)>=1E-13 y los intentos sean menores al valor de "a"
 
                         intentos = intentos + 1

@@ -355,10 +355,8 @@ Partial Public Class Vertedores
             wstream.Write("Altura del vertedor (w), m       " + vbCrLf + TextBox4.Text + vbCrLf)
             wstream.Write("Inclinación del vertedor, grados " + vbCrLf + TextBox5.Text + vbCrLf)
             wstream.Write("**************Resultados**************" + vbCrLf)
-            ' mu and Q are the last values computed on any tab, not necessarily the rectangular
-            ' one.
-            wstream.Write("Coeficiente de descarga (cd)      " + vbCrLf + CStr(mu) + vbCrLf)
-            wstream.Write("Gasto (Q), m^3/s                  " + vbCrLf + CStr(Q) + vbCrLf)
+            wstream.Write("Coeficiente de descarga (cd)      " + vbCrLf + TextBox6.Text + vbCrLf)
+            wstream.Write("Gasto (Q), m^3/s                  " + vbCrLf + TextBox7.Text + vbCrLf)
         ElseIf TabControl2.SelectedTab Is TabPage6 Then
             wstream.Write("*******Vertedor Triangular************" + vbCrLf)
             wstream.Write("Carga del vertedor (h), m        " + vbCrLf + TextBox8.Text + vbCrLf)

@@ -66,7 +66,8 @@ Public Class graficas
         End If
 
         ' Keeps the first ene-3 collected values and drops the last three; with 10 rows read,
-        ' indexes 0..6 remain.
+        ' indexes 0..6 remain. Fewer than 6 rows leave no segment to draw.
+        If ene < 6 Then Exit Sub
         ReDim Preserve x(ene - 4), y(ene - 4)
         ene = 1
         i = x.Length - 1
@@ -79,8 +80,7 @@ Public Class graficas
         ReDim Preserve x(i - 1), y(i - 1)
         ene = 1
         i = x.Length - 1
-        ' Limits come from the first and last points only, so points outside that range fall off
-        ' the plotted area.
+        ' Limits start from the first and last points and widen to any point beyond them.
         If (x(0) > x(i)) Then                   ' Asigna valores a las variables de xMin, xMax, yMin y yMax
             xMax = x(0)
             xMin = x(i)
@@ -95,6 +95,10 @@ Public Class graficas
             yMax = y(i)
             yMin = y(0)
         End If
+        For ene = 0 To i
+            xMax = Math.Max(xMax, x(ene)) : xMin = Math.Min(xMin, x(ene))
+            yMax = Math.Max(yMax, y(ene)) : yMin = Math.Min(yMin, y(ene))
+        Next
 
         ' matriz de transformacion
         matriz = New Drawing2D.Matrix()
@@ -139,6 +143,7 @@ Public Class graficas
             ctCoordX.Text = String.Format("{0:F4}", coordX)
             ctCoordY.Text = String.Format("{0:F4}", coordY)
         End If
+        lapiz.Dispose() : lateral.Dispose() : ptoMin.Dispose() : tresL.Dispose() : matriz.Dispose()
     End Sub
 
 

@@ -49,6 +49,7 @@ Public Class graficasEs
                 x(i - 1) = x(i + 2)
                 Yp(i - 1) = Yp(i + 2)
             Next
+            i = final + 1
             '----------------------------------------------
         ElseIf Es.TabControl1.SelectedTab Is Es.TabPage2 Then
             '---------------Llenando la tabla del dSimpson Uno Tercio-----------------------
@@ -84,8 +85,8 @@ Public Class graficasEs
         '-------------------------------------------------------------------------
 
         ReDim Preserve x(i - 4)
-        ' Keeps the first i - 3 entries. After the Trapecial shift, i holds that loop's exit value
-        ' (final - 2), not the row count. With fewer than four entries, x(0) below or this ReDim
+        ' Keeps the first i - 3 entries, i being the row count; after the Trapecial shift these are
+        ' the rows from the fourth on. With fewer than four entries, x(0) below or this ReDim
         ' throws.
         ReDim Preserve Yp(i - 4)
         final = x.Length - 1
@@ -151,6 +152,7 @@ Public Class graficasEs
             ctCoordX.Text = String.Format("{0:F4}", Xg)
             ctCoordY.Text = String.Format("{0:F4}", Yg)
         End If
+        pincel.Dispose() : path.Dispose() : path1.Dispose() : path2.Dispose() : matriz.Dispose()
     End Sub
 
     ''' <summary>
