@@ -28,6 +28,9 @@ Public Class FevTests
         Assert.InRange(xt, 0.0, 100.0)
         Assert.Equal(0.0, t.First()(0))
         Assert.Equal(100.0, t.Last()(0))
+        Assert.Contains(t, Function(r) r(0) = Math.Round(xt, 4) And r(1) = Math.Round(yt, 4))
+        Dim d = FEV_perfil(2, 1, 100, xt, yt, 0.05, 0, 0.015, 0.05)
+        Assert.Equal(t.Select(Function(r) r(1)), d.Select(Function(v) Math.Round(v, 4)))
         Assert.True(Ventanas.graficas.Visible)
         Ventanas.graficas.Hide()
         f.Hide()
@@ -51,8 +54,8 @@ Public Class FevTests
         Dim Qx = Val(Qi) + Val(q) * extremo
         Assert.Equal(extremo, Val(f.TextBox9.Text))
         Assert.Equal(Math.Round(TC_Trapecial.Trapecial_TC(2, 1, 1, Qx ^ 2 / 9.81), 4), Val(f.TextBox10.Text))
-        Assert.InRange(t.First()(0), 0.0, 1.0)
-        Assert.InRange(t.Last()(0), 99.0, 100.0)
+        Assert.Equal(0.0, t.First()(0))
+        Assert.Equal(100.0, t.Last()(0))
         f.Hide()
     End Sub
 End Class

@@ -107,6 +107,39 @@ Public Class FgvTests
     End Sub
 
     <Fact>
+    Public Sub PipesTakeTheNormalDepthThatExistsAndNoneOnAFlatBed()
+        Dim f = Ventanas.FGV
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage2
+        Llenar({f.TextBox13, f.TextBox14, f.TextBox15, f.TextBox16, f.TextBox17, f.TextBox19, f.TextBox20, f.TextBox23}, {"2", "0.001", "0.5", "0.015", "1", "1.95", "0", "1.9"})
+        f.RadioButton7.Checked = True
+        f.RadioButton10.Checked = True
+        f.Button2.PerformClick()
+        Assert.Equal(Math.Round(Circular_TN(2, 0.5 * 0.015 / 0.001 ^ 0.5), 4), Val(f.TextBox22.Text))
+        Assert.Equal("M1", f.Label30.Text)
+        Assert.Equal("subcrítico", f.Label24.Text)
+        f.TextBox14.Text = "0" : f.TextBox23.Text = "1.98"
+        f.Button2.PerformClick()
+        Assert.Equal("H2", f.Label30.Text)
+        Assert.Equal("", f.Label24.Text)
+        f.TabControl1.SelectedTab = f.TabPage4
+        Llenar({f.TextBox37, f.TextBox38, f.TextBox39, f.TextBox40, f.TextBox41, f.TextBox43, f.TextBox44, f.TextBox47}, {"2", "0.001", "0.5", "0.015", "1", "1.95", "0", "1.9"})
+        f.RadioButton17.Checked = True
+        f.RadioButton20.Checked = True
+        f.Button4.PerformClick()
+        Assert.Equal(Math.Round(Herradura_TN(2, 0.5 * 0.015 / 0.001 ^ 0.5), 4), Val(f.TextBox46.Text))
+        Assert.Equal("subcrítico", f.Label24.Text)
+        f.TextBox38.Text = "-0.001" : f.TextBox47.Text = "1.98"
+        f.Button4.PerformClick()
+        Assert.Equal("A2", f.Label90.Text)
+        Assert.Equal("", f.Label24.Text)
+        Application.DoEvents()
+        f.TextBox13.Text = "" : f.TextBox37.Text = ""
+        Ventanas.graficas.Hide()
+        f.Hide()
+    End Sub
+
+    <Fact>
     Public Sub SavedReportHoldsDataAndTable()
         Dim f = Ventanas.FGV
         Dim t = Trapecio("0.001", "2", f.RadioButton3, "")

@@ -85,4 +85,31 @@ Public Class TiranteNormalTests
         fgv.Hide()
         Assert.False(m.Visible)
     End Sub
+
+    <Fact>
+    Public Sub ManningKeepsPipeCementAndReadsPresetsInACommaCulture()
+        Dim m = Ventanas.Manning
+        Dim cemento = Function() m.ComboBox2.Items.OfType(Of String)().Count(Function(i) i = "Cemento pulido")
+        m.ComboBox1.SelectedItem = "Excavado o dragrado"
+        m.ComboBox1.SelectedItem = "Conductos cerrados que fluyen parcialmente llenos"
+        Assert.Equal(1, cemento())
+        m.ComboBox1.SelectedItem = "Canales revestidos o desarmables"
+        m.ComboBox1.SelectedItem = "Conductos cerrados que fluyen parcialmente llenos"
+        Assert.Equal(1, cemento())
+        Assert.Contains("Latón", m.ComboBox2.Items.OfType(Of String)())
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+        Try
+            m.Show()
+            m.TabControl1.SelectedIndex = 2
+            m.TextBox4.Text = "0" : m.TextBox5.Text = "0" : m.TextBox6.Text = "0" : m.TextBox7.Text = "0"
+            m.ComboBox4.SelectedItem = "En tierra"
+            m.ComboBox9.SelectedItem = "Apreciable, si  1.2<= s <1.5"
+            m.Button5.PerformClick()
+            Assert.Equal(0.02 * 1.15, CDbl(m.TextBox9.Text), 5)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+            m.Hide()
+        End Try
+    End Sub
 End Class
