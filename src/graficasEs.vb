@@ -43,9 +43,9 @@ Public Class graficasEs
             ReDim Preserve Yp(i - 1)
             final = x.Length - 1
             '--------------Ordenando los puntos---------------
-            For i = 1 To final - 3
-                ' Moves every entry down three places, dropping the first three rows; the last
-                ' three slots keep their old values.
+            For i = 1 To final - 2
+                ' Moves every entry, the last one included, down three places, dropping the first
+                ' three rows; the last three slots keep their old values.
                 x(i - 1) = x(i + 2)
                 Yp(i - 1) = Yp(i + 2)
             Next
