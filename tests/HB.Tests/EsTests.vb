@@ -16,6 +16,8 @@ Public Class EsTests
         es.Button1.PerformClick()
         Assert.Equal(filas, es.DataGridView5.Rows.Count)
         Assert.True(Ventanas.graficasEs.Visible)
+        Dim ultima = CDbl(es.DataGridView5.Rows(filas - 1).Cells(1).Value)
+        Assert.Equal(ultima.ToString("F4"), GraficasTests.EsquinaSuperior(Ventanas.graficasEs)(1))
         Application.DoEvents()
         Ventanas.graficasEs.Hide()
         es.Hide()

@@ -17,7 +17,7 @@ Public Class GraficasTests
     End Function
 
     ''' <summary>Paints a graph window with the crosshair held at its top-left corner and returns the coordinates it shows there.</summary>
-    Private Shared Function EsquinaSuperior(f As Form) As String()
+    Friend Shared Function EsquinaSuperior(f As Form) As String()
         Dim caja = Control(Of PictureBox)(f, "ciFuncion")
         Dim raton = GetType(Windows.Forms.Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance)
         raton.Invoke(caja, {New MouseEventArgs(MouseButtons.Left, 0, 0, 0, 0)})
@@ -68,18 +68,5 @@ Public Class GraficasTests
         Next
         Assert.Equal({"1.0000", "5.0000"}, EsquinaSuperior(Ventanas.graficas).Select(Function(t) t.Replace(",", ".")))
         fgv.DataGridView1.Rows.Clear()
-    End Sub
-
-    <Fact>
-    Public Sub EnergyGraphReachesTheDeepestRow()
-        Dim es = Ventanas.Es
-        es.Show()
-        es.TabControl1.SelectedTab = es.Trapecial
-        es.TextBox1.Text = "2" : es.TextBox2.Text = "0" : es.TextBox3.Text = "0" : es.TextBox4.Text = "1" : es.TextBox5.Text = "4" : es.TextBox6.Text = "1"
-        es.Button1.PerformClick()
-        Dim ultima = CDbl(es.DataGridView5.Rows(es.DataGridView5.Rows.Count - 1).Cells(1).Value)
-        Assert.Equal(ultima.ToString("F4"), EsquinaSuperior(Ventanas.graficasEs)(1))
-        Ventanas.graficasEs.Hide()
-        es.Hide()
     End Sub
 End Class
