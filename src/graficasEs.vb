@@ -105,9 +105,12 @@ Public Class graficasEs
             Xmin = Val(Es.TextBox30.Text)
         End If
         '-----------------------------------------------------------------------------------------------------------------
+        ' E falls from the shallowest row and rises again on the deep ones, so Xmax is searched.
         Xmax = x(0)
-        ' The bounds come from the array ends, not a search; equal bounds make a scale divisor
-        ' zero.
+        For i = 1 To final
+            Xmax = Math.Max(Xmax, x(i))
+        Next
+        ' The depths ascend, so their bounds are the array ends.
         Ymin = Yp(0)
         Ymax = Yp(Yp.Length - 1)
         matriz = New Matrix

@@ -16,11 +16,11 @@ Public Class GraficasTests
         Return CType(f.GetType().GetProperty(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
     End Function
 
-    ''' <summary>Paints a graph window with the crosshair held at its top-left corner and returns the coordinates it shows there.</summary>
-    Friend Shared Function EsquinaSuperior(f As Form) As String()
+    ''' <summary>Paints a graph window with the crosshair held at its top-left corner, or top-right, and returns the coordinates it shows there.</summary>
+    Friend Shared Function EsquinaSuperior(f As Form, Optional derecha As Boolean = False) As String()
         Dim caja = Control(Of PictureBox)(f, "ciFuncion")
         Dim raton = GetType(Windows.Forms.Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance)
-        raton.Invoke(caja, {New MouseEventArgs(MouseButtons.Left, 0, 0, 0, 0)})
+        raton.Invoke(caja, {New MouseEventArgs(MouseButtons.Left, 0, If(derecha, caja.Width - 5, 0), 0, 0)})
         Using bmp As New Bitmap(caja.Width, caja.Height)
             caja.DrawToBitmap(bmp, New Rectangle(0, 0, caja.Width, caja.Height))
         End Using
