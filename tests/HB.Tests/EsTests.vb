@@ -16,7 +16,7 @@ Public Class EsTests
         es.Button1.PerformClick()
         Assert.Equal(filas, es.DataGridView5.Rows.Count)
         Assert.True(Ventanas.graficasEs.Visible)
-        Dim tabla = es.DataGridView5.Rows.Cast(Of DataGridViewRow)().Skip(3).Select(Function(r) New Double() {CDbl(r.Cells(0).Value), CDbl(r.Cells(1).Value)}).ToArray()
+        Dim tabla = FgvTests.Tabla(es.DataGridView5).Skip(3).ToArray()
         Assert.Equal({tabla.Max(Function(r) r(0)).ToString("F4"), tabla.Last()(1).ToString("F4")}, GraficasTests.EsquinaSuperior(Ventanas.graficasEs, True))
         Application.DoEvents()
         Ventanas.graficasEs.Hide()

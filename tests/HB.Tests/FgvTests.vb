@@ -1,5 +1,5 @@
 Public Class FgvTests
-    Private Shared Function Tabla(dgv As DataGridView) As Double()()
+    Friend Shared Function Tabla(dgv As DataGridView) As Double()()
         Return dgv.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) New Double() {CDbl(r.Cells(0).Value), CDbl(r.Cells(1).Value)}).ToArray()
     End Function
 
