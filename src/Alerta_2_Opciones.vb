@@ -87,7 +87,7 @@ Public Class Alerta_2_Opciones
             D = Val(Geom.TextBox20.Text)
             Rh = Val(Geom.TextBox25.Text)
 
-            TextBox1.Text = "Seleccione el tirante deseado:" + vbCrLf + vbCrLf + " Opción 1= " & Str(Round(herradura_Yy_RD.Y_RD_herradura(Rh, D), 4)) & "    Opción 2= " & Str(Round(herradura_Y_RD.Yy_RD_herradura(Rh, D), 4))
+            TextBox1.Text = "Seleccione el tirante deseado:" + vbCrLf + vbCrLf + " Opción 1= " & Str(Round(herradura_Y_RD.Y_RD_herradura(Rh, D), 4)) & "    Opción 2= " & Str(Round(herradura_Yy_RD.Yy_RD_herradura(Rh, D), 4))
 
         End If
 

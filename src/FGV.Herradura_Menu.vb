@@ -270,7 +270,7 @@ Partial Public Class FGV
         Shell("C:\WINDOWS\system32\calc.exe", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub GuradarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuradarToolStripMenuItem.Click
+    Private Sub GuardarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripMenuItem.Click
         SaveFileDialog1.ShowDialog()
     End Sub
 

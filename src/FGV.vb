@@ -108,7 +108,7 @@ Partial Public Class FGV
             TextBox10.Text = "No existe"
         Else
             ' k is passed for both side arguments, so both sides get the same value.
-            yn = Trapecial_TN1(b, k, k, kn)
+            yn = Trapecial_TN(b, k, k, kn)
             TextBox10.Text = Math.Round(yn, 4)
         End If
     End Sub
@@ -141,7 +141,7 @@ Partial Public Class FGV
         ElseIf S < 0 Then
             TextBox10.Text = "No existe"
         Else
-            yn = Trapecial_TN1(b, k, k, kn)
+            yn = Trapecial_TN(b, k, k, kn)
             TextBox10.Text = Math.Round(yn, 4)
         End If
 
@@ -262,7 +262,7 @@ Partial Public Class FGV
                 h = pasox * hx
                 ' With L = 0 no profile is computed, but the graph window is still shown.
                 If L <> 0 Then
-                    FGV_dx_Traecial(Q, S, n, b, k, y, L, Li, h, hx, yf, theta, alpha, dibujo, xce, yce)
+                    FGV_dx_Trapecial(Q, S, n, b, k, y, L, Li, h, hx, yf, theta, alpha, dibujo, xce, yce)
                 End If
 
             End If

@@ -5,7 +5,7 @@ Module FGV_dx_trapecial_RK
     ''' step. Lf is scaled by hx before it sets the step count. Returns only the thinned depths that
     ''' are plotted.
     ''' </summary>
-    Public Function FGV_dx_Traecial(ByVal Q As Double, ByVal S As Double, ByVal n As Double, ByVal b As Double, ByVal k As Double, ByVal y1 As Double, ByVal Lf As Double, ByVal Li As Double, ByVal h As Double, ByVal hx As Double, ByVal yf As Double, ByVal theta As Double, ByVal alpha As Double, ByVal dibujo As Graphics, ByVal xce As Integer, ByVal yce As Integer) As Double()
+    Public Function FGV_dx_Trapecial(ByVal Q As Double, ByVal S As Double, ByVal n As Double, ByVal b As Double, ByVal k As Double, ByVal y1 As Double, ByVal Lf As Double, ByVal Li As Double, ByVal h As Double, ByVal hx As Double, ByVal yf As Double, ByVal theta As Double, ByVal alpha As Double, ByVal dibujo As Graphics, ByVal xce As Integer, ByVal yce As Integer) As Double()
         Dim B1 As Double
         Dim acc As Integer
         Dim g = 9.81 'm/s2

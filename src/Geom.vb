@@ -251,7 +251,7 @@ Partial Public Class Geom
             ElseIf Hay(TextBox24) Then
                 y = If(Alerta_2_Opciones.Opcion1(), Y_inf_TD_herradura(Val(TextBox24.Text), D), Y_sup_TD_herradura(Val(TextBox24.Text), D))
             ElseIf Hay(TextBox25) Then
-                y = If(Alerta_2_Opciones.Opcion1(), herradura_Yy_RD.Y_RD_herradura(Val(TextBox25.Text), D), herradura_Y_RD.Yy_RD_herradura(Val(TextBox25.Text), D))
+                y = If(Alerta_2_Opciones.Opcion1(), herradura_Y_RD.Y_RD_herradura(Val(TextBox25.Text), D), herradura_Yy_RD.Yy_RD_herradura(Val(TextBox25.Text), D))
             Else
                 MsgBox("Falta el tirante o un segundo parámetro (P, A, T o Rh).")
                 Exit Sub
@@ -312,7 +312,7 @@ Partial Public Class Geom
         Shell("C:\WINDOWS\system32\calc.exe", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub GuradarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GuradarToolStripMenuItem.Click
+    Private Sub GuardarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GuardarToolStripMenuItem.Click
         SaveFileDialog1.ShowDialog()
     End Sub
 

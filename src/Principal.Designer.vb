@@ -23,7 +23,7 @@ Partial Class Principal
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Principal))
-        Me.Geomtria = New System.Windows.Forms.Button()
+        Me.Geometria = New System.Windows.Forms.Button()
         Me.T_Normal = New System.Windows.Forms.Button()
         Me.T_Critico = New System.Windows.Forms.Button()
         Me.Salto_Hidra = New System.Windows.Forms.Button()
@@ -33,16 +33,16 @@ Partial Class Principal
         Me.E_especifica = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'Geomtria
+        'Geometria
         '
-        Me.Geomtria.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.Geomtria.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Geomtria.Location = New System.Drawing.Point(16, 25)
-        Me.Geomtria.Name = "Geomtria"
-        Me.Geomtria.Size = New System.Drawing.Size(142, 100)
-        Me.Geomtria.TabIndex = 2
-        Me.Geomtria.Text = "Geometría"
-        Me.Geomtria.UseVisualStyleBackColor = False
+        Me.Geometria.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Geometria.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Geometria.Location = New System.Drawing.Point(16, 25)
+        Me.Geometria.Name = "Geometria"
+        Me.Geometria.Size = New System.Drawing.Size(142, 100)
+        Me.Geometria.TabIndex = 2
+        Me.Geometria.Text = "Geometría"
+        Me.Geometria.UseVisualStyleBackColor = False
         '
         'T_Normal
         '
@@ -137,7 +137,7 @@ Partial Class Principal
         Me.Controls.Add(Me.Salto_Hidra)
         Me.Controls.Add(Me.T_Critico)
         Me.Controls.Add(Me.T_Normal)
-        Me.Controls.Add(Me.Geomtria)
+        Me.Controls.Add(Me.Geometria)
         Me.DoubleBuffered = True
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
@@ -148,7 +148,7 @@ Partial Class Principal
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Geomtria As System.Windows.Forms.Button
+    Friend WithEvents Geometria As System.Windows.Forms.Button
     Friend WithEvents T_Normal As System.Windows.Forms.Button
     Friend WithEvents T_Critico As System.Windows.Forms.Button
     Friend WithEvents Salto_Hidra As System.Windows.Forms.Button

@@ -2,7 +2,7 @@ Public Class Principal
     ''' <summary>
     ''' Show is non-modal, so the menu stays usable and several tools can be open at once.
     ''' </summary>
-    Private Sub Geomtria_Click(sender As System.Object, e As System.EventArgs) Handles Geomtria.Click
+    Private Sub Geometria_Click(sender As System.Object, e As System.EventArgs) Handles Geometria.Click
         Geom.Show()
     End Sub
 

@@ -1,7 +1,7 @@
 Module TC_Trapecial
     ''' <summary>
     ''' Bisects for the critical depth, where A^3/T equals Kc for base b with k and k1, doubling the
-    ''' upper bound from 100 until the sign changes, as Trapecial_TN1 does for the normal depth.
+    ''' upper bound from 100 until the sign changes, as Trapecial_TN does for the normal depth.
     ''' </summary>
     Public Function Trapecial_TC(ByVal b As Double, ByVal k As Double, ByVal k1 As Double, ByVal Kc As Double) As Double
         Dim Dy1, Dy2, E, G, H, i, Max As Double

@@ -18,7 +18,7 @@ Public Class Tirante_Normal
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim kn As Double
         If Kn_de(Val(TextBox4.Text), Val(TextBox5.Text), Val(TextBox6.Text), TextBox7, kn) Then
-            TextBox7.Text = Math.Round(Trapecial_TN1(Val(TextBox1.Text), Val(TextBox2.Text), Val(TextBox3.Text), kn), 4)
+            TextBox7.Text = Math.Round(Trapecial_TN(Val(TextBox1.Text), Val(TextBox2.Text), Val(TextBox3.Text), kn), 4)
         End If
     End Sub
 

@@ -6,8 +6,8 @@ Public Class graficas
     Private x1, y1, x2, y2, y11, y22, x11, x22 As Integer
     Private botonPulsado As Boolean
 
-    '_____________________________________________________________________________Form1_Load Variable de calidad de la gráfica 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    '_____________________________________________________________________________graficas_Load Variable de calidad de la gráfica 
+    Private Sub graficas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         calidad = Drawing2D.SmoothingMode.HighQuality
     End Sub
 

@@ -12,7 +12,7 @@ Public Class graficasEs
     Dim x1, y1, x2, y2, y11, y22, x11, x22 As Integer
     Dim botonPulsado As Boolean
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub graficasEs_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '-----------------------Mejora calidad gráfica-----------------
         calidad = SmoothingMode.HighQuality
     End Sub

@@ -3,7 +3,7 @@ Public Class WindowsTests
     Public Sub MainWindowOpensEachTool()
         Dim p As New Principal()
         p.Show()
-        p.Geomtria.PerformClick()
+        p.Geometria.PerformClick()
         Assert.True(Ventanas.Geom.Visible)
         p.T_Normal.PerformClick()
         Assert.True(Ventanas.Tirante_Normal.Visible)

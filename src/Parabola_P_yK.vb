@@ -1,7 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Module Parabola_P_yKvb
+Module Parabola_P_yK
     ''' <summary>
     ''' T comes from y and k first, then the same two-branch perimeter applies. y = 1 and k = 1 give
     ''' T = 2 and num_a = 2, so the exact branch is used.

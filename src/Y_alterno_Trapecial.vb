@@ -1,4 +1,4 @@
-Module Y_aterno_Trapecial
+Module Y_alterno_Trapecial
     Function Y_a_Trapecial(ByVal b As Double, ByVal g As Double, ByVal y As Double, ByVal k As Double, ByVal k1 As Double, ByVal Q As Double, ByVal alpha As Double, ByVal theta As Double) As Double
         Dim InYm, LsYm As Double
         Dim Yer, Ysr, Ymr, Cont, Emax As Double

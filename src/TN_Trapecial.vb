@@ -1,9 +1,9 @@
-Module TN_Trapecial1
+Module TN_Trapecial
     ''' <summary>
     ''' Bisects for the depth where A^(5/3)/P^(2/3) equals Kn for base b with k and k1, doubling the
     ''' upper bound from 100 until the sign changes.
     ''' </summary>
-    Public Function Trapecial_TN1(ByVal b As Double, ByVal k As Double, ByVal k1 As Double, ByVal Kn As Double) As Double
+    Public Function Trapecial_TN(ByVal b As Double, ByVal k As Double, ByVal k1 As Double, ByVal Kn As Double) As Double
         Dim Dy0, Dy1, Dy2, E, G, H, i, Area0, Area1, area2, perim0, perim1, perim2, Max, Iteracio As Double
         Const TOL As Double = 0.0000000000001
         Dim vioren As Double
@@ -62,6 +62,6 @@ Module TN_Trapecial1
             Next L
         End If
         ' Dy2 is still 0 if no sign change was found within 30 doublings.
-        Trapecial_TN1 = Dy2
+        Trapecial_TN = Dy2
     End Function
 End Module
