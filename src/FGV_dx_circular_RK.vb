@@ -118,7 +118,7 @@ Module FGV_dx_circular_RK
             ' The stop test runs after the current depth is stored and before it is advanced, so
             ' the depth computed in the last pass is dropped. It stops at Lf/h rounded to a whole
             ' step count, within 0.0001 of yf, or above the diameter D.
-            If j = Math.Abs(Lf / h \ 1) Or Math.Abs(y1 - yf) < Math.Abs(0.0001) Or y1 > D Then c = 1
+            If j = Math.Abs(Lf / h \ 1) Or Math.Abs(y1 - yf) < 0.0001 Or y1 > D Then c = 1
             y1 = y1 + (1 / 6 * (p1 + 2 * p2 + 2 * p3 + p4))
             Li = Li + h
             j = j + 1
@@ -151,7 +151,6 @@ Module FGV_dx_circular_RK
 
         ReDim Preserve x(i1)
         ReDim Preserve y5(i1)
-        Dim yca() As Double = y5
 
         ' Trims the plotted arrays to exactly the i1 sampled points, while x and y5 above keep one
         ' extra slot left at zero.
@@ -160,7 +159,7 @@ Module FGV_dx_circular_RK
 
         Graficar.Graf_perfil(x3, y4, S, dibujo, xce, yce)
 
-        Return yca
+        Return y5
     End Function
 
 End Module

@@ -20,16 +20,15 @@ Module FGV_dx_trapecial_RK
         Dim yk4 As Double
         Dim A_byk As Double
         Dim P As Double
-        Dim Tt As Double
-        Dim Acher As Double
-        Dim Hf As Double
-        Dim Fr2 As Double
-        Dim T_homo As Double
+        Dim v As Double
+        Dim T As Double
+        Dim Rh As Double
+        Dim Fr As Double
+        Dim Sf As Double
         Dim yy As Double() ' son las calculadas
         Dim yy2 As Double() ' las que grafica
         Dim xx As Double()
         Dim xx2 As Double()
-        Dim yn As Double() ' para utilizar en Devolver variables 
         Dim EE As Double()
         Dim EE2 As Double()
         Dim EE_g As Double()
@@ -46,53 +45,52 @@ Module FGV_dx_trapecial_RK
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, y1)
             'velocidad
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, y1)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, y1)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            ' Manning friction slope (n V / R^(2/3))^2, with Tt the velocity and Hf the hydraulic
-            ' radius; n = 0.015, V = 1, R = 1 gives 0.000225.
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, y1)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            ' Manning friction slope (n v / Rh^(2/3))^2; n = 0.015, v = 1, Rh = 1 gives 0.000225.
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
             'el delta para x
-            B1 = (S - T_homo) / (1 - Fr2 ^ 2)
-            ' Near critical depth 1 - Fr2^2 tends to zero, and the Double division yields a huge
+            B1 = (S - Sf) / (1 - Fr ^ 2)
+            ' Near critical depth 1 - Fr^2 tends to zero, and the Double division yields a huge
             ' value, Infinity or NaN instead of an error.
             k1 = h * B1
             yk2 = y1 + 0.5 * k1
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk2)
             'velocidad
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk2)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk2)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk2)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
             'el delta para x
-            B1 = (S - T_homo) / (1 - Fr2 ^ 2)
+            B1 = (S - Sf) / (1 - Fr ^ 2)
             k2 = h * B1
             yk3 = y1 + 0.5 * k2
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk3)
             'velocidad
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk3)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk3)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk3)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
             'el delta para x
-            B1 = (S - T_homo) / (1 - Fr2 ^ 2)
+            B1 = (S - Sf) / (1 - Fr ^ 2)
             k3 = h * B1
             yk4 = y1 + k3
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk4)
             'velocidad
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk4)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk4)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk4)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
             'el delta para x
-            B1 = (S - T_homo) / (1 - Fr2 ^ 2)
+            B1 = (S - Sf) / (1 - Fr ^ 2)
             k4 = h * B1
             ReDim Preserve xx(contador), yy(contador), EE2(contador), EE(contador) ' se redimensionan
             'ponemos valor a las variables
@@ -107,7 +105,7 @@ Module FGV_dx_trapecial_RK
             val_delta_x = val_delta_x + (h)
 
             ' para indicaciones nuevas
-            If contador = Abs(CLng(Lf / h) \ 1) Or Abs(y1 - yf) < Abs(0.0001) Then acc = 1
+            If contador = Abs(Lf / h \ 1) Or Abs(y1 - yf) < 0.0001 Then acc = 1
             ' The stop flag is set before this update, so one more step runs and its result is
             ' never stored.
             y1 = y1 + 1 / 6 * (k1 + 2 * k2 + 2 * k3 + k4)
@@ -134,9 +132,8 @@ Module FGV_dx_trapecial_RK
             End If
         Next
         ReDim Preserve xx2(contador2 - 1), yy2(contador2 - 1)
-        yn = yy2
         ReDim Preserve EE2_g(contador2 - 1), EE_g(contador2 - 1)
         Graficar.Graf_perfil(EE2_g, EE_g, S, dibujo, xce, yce)
-        Return yn
+        Return yy2
     End Function
 End Module

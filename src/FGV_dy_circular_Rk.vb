@@ -30,7 +30,7 @@ Module FGV_dy_circular_Rk
 
         ' Stops once the remaining gap is within one step, before a step passes the diameter D,
         ' or after 100 steps.
-        Do While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > Math.Abs(0.000001) And y1 + h <= D And j < 100
+        Do While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > 0.000001 And y1 + h <= D And j < 100
             A = Circulo_A_dy.A_Dy_circulo(D, y1)
             P = Circulo_P_Dy.P_Dy_Circulo(D, y1)
             T = Circulo_T_Dy.T_Dy_Circulo(D, y1)
@@ -116,14 +116,13 @@ Module FGV_dy_circular_Rk
         y(j) = Li
         FGV.DataGridView1.Rows.Add(Math.Round(y(j), 4), Math.Round(y2(j), 4))
 
-        Dim pr1() As Double = y2
         ReDim Preserve x2(j - 1)
         ReDim Preserve x3(j - 1)
 
         Graficar.Graf_perfil(x2, x3, S, dibujo, xce, yce)
 
 
-        Return pr1
+        Return y2
 
     End Function
 

@@ -18,62 +18,62 @@ Module FGV_dy_trapecial_Rk
         Dim yk4 As Double
         Dim A_byk As Double
         Dim P As Double
-        Dim Tt As Double
-        Dim Acher As Double
-        Dim Hf As Double
-        Dim Fr2 As Double
-        Dim T_homo As Double
+        Dim v As Double
+        Dim T As Double
+        Dim Rh As Double
+        Dim Fr As Double
+        Dim Sf As Double
         Dim yy2() As Double
         Dim xx() As Double
         Dim EE2() As Double
         Dim EE() As Double
         Dim ytotal As Double = 0
         ' There is no partial last step: y1 = 1.0, yf = 1.25, h = 0.1 stops at 1.2.
-        While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > Math.Abs(10 ^ (-5))
+        While Math.Abs(y1 - yf) > Math.Abs(h) And Math.Abs(y1 - yf) > 10 ^ (-5)
             'Calculo de k1
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, y1)
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, y1)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, y1)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, y1)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
             ' Reciprocal of the dx form; it is zero at critical depth and divides by zero where
             ' the friction slope equals S.
-            B1 = (1 - Fr2 ^ 2) / (S - T_homo)
+            B1 = (1 - Fr ^ 2) / (S - Sf)
             k1 = h * B1
             'calculo de k2
             yk2 = y1 + 0.5 * h
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk2)
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk2)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk2)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
-            B1 = (1 - Fr2 ^ 2) / (S - T_homo)
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk2)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
+            B1 = (1 - Fr ^ 2) / (S - Sf)
             k2 = h * B1
             'calculo de k3
             yk3 = y1 + 0.5 * h
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk3)
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk3)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk3)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
-            B1 = (1 - Fr2 ^ 2) / (S - T_homo)
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk3)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
+            B1 = (1 - Fr ^ 2) / (S - Sf)
             k3 = h * B1
             'calculo de k4
             yk4 = y1 + h
             A_byk = Trapecio_A_byk.A_byk_trapecio(b, k, k, yk4)
             P = Trapecio_P_byk.P_byk_trapecio(b, k, k, yk4)
-            Acher = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk4)
-            Hf = A_byk / P
-            Tt = Q / A_byk
-            Fr2 = No_Froude.Froude(A_byk, g, Tt, alpha, theta, Acher)
-            T_homo = (n * Tt / Hf ^ 0.6666666666666666) ^ 2
-            B1 = (1 - Fr2 ^ 2) / (S - T_homo)
+            T = Trapecio_T_byk.T_byk_trapecio(b, k, k, yk4)
+            Rh = A_byk / P
+            v = Q / A_byk
+            Fr = No_Froude.Froude(A_byk, g, v, alpha, theta, T)
+            Sf = (n * v / Rh ^ 0.6666666666666666) ^ 2
+            B1 = (1 - Fr ^ 2) / (S - Sf)
             k4 = h * B1
 
             'se redimensiona

@@ -6,23 +6,23 @@ Module TC_Trapecial
     Public Function Trapecial_TC(ByVal b As Double, ByVal k As Double, ByVal k1 As Double, ByVal Kc As Double) As Double
         Dim Dy1, Dy2, E, G, H, i, Max As Double
         Const TOL As Double = 0.0000000000001
-        Dim vioren As Double
-        vioren = 0
+        Dim Dy0 As Double
+        Dy0 = 0
         Dy1 = 100
 
         ' With no base, the lower bound starts just above zero depth, where T is not zero.
         If b = 0 Then
-            vioren = 0.0000001
+            Dy0 = 0.0000001
         End If
 
         If (b = 0) And (k = 0) And (k1 = 0) Then
             MsgBox("favor de ingresar base o talud diferentes de cero")
         Else
             For L As Integer = 1 To 30
-                E = (A_byk_trapecio(b, k, k1, vioren) ^ 3) / T_byk_trapecio(b, k, k1, vioren) - Kc
+                E = (A_byk_trapecio(b, k, k1, Dy0) ^ 3) / T_byk_trapecio(b, k, k1, Dy0) - Kc
                 G = (A_byk_trapecio(b, k, k1, Dy1) ^ 3) / T_byk_trapecio(b, k, k1, Dy1) - Kc
                 If (E * G < 0) Then
-                    Dy2 = (vioren + Dy1) / 2
+                    Dy2 = (Dy0 + Dy1) / 2
                     H = (A_byk_trapecio(b, k, k1, Dy2) ^ 3) / T_byk_trapecio(b, k, k1, Dy2) - Kc
                     i = 1
                     Max = 1000
@@ -31,15 +31,15 @@ Module TC_Trapecial
                         If (G * H > 0) Then
                             Dy1 = Dy2
                         Else
-                            vioren = Dy2
+                            Dy0 = Dy2
                         End If
-                        Dy2 = (vioren + Dy1) / 2
+                        Dy2 = (Dy0 + Dy1) / 2
                         G = (A_byk_trapecio(b, k, k1, Dy1) ^ 3) / T_byk_trapecio(b, k, k1, Dy1) - Kc
                         H = (A_byk_trapecio(b, k, k1, Dy2) ^ 3) / T_byk_trapecio(b, k, k1, Dy2) - Kc
                     End While
                     Exit For
                 Else
-                    vioren = Dy1
+                    Dy0 = Dy1
                     Dy1 = Dy1 * 2
                 End If
             Next L

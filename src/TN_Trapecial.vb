@@ -6,13 +6,12 @@ Module TN_Trapecial
     Public Function Trapecial_TN(ByVal b As Double, ByVal k As Double, ByVal k1 As Double, ByVal Kn As Double) As Double
         Dim Dy0, Dy1, Dy2, E, G, H, i, Area0, Area1, area2, perim0, perim1, perim2, Max, Iteracio As Double
         Const TOL As Double = 0.0000000000001
-        Dim vioren As Double
-        vioren = 0
+        Dy0 = 0
         Dy1 = 100
 
         ' With no base, the lower bound starts just above zero depth instead of at it.
         If b = 0 Then
-            vioren = 0.0000001
+            Dy0 = 0.0000001
         End If
 
         ' When every dimension is zero there is no section, so Dy2 stays 0 and 0 is returned.
@@ -21,15 +20,15 @@ Module TN_Trapecial
         Else
 
             For L As Integer = 1 To 30
-                Area0 = A_byk_trapecio(b, k, k1, vioren)
+                Area0 = A_byk_trapecio(b, k, k1, Dy0)
                 Area1 = A_byk_trapecio(b, k, k1, Dy1)
-                perim0 = P_byk_trapecio(b, k, k1, vioren)
+                perim0 = P_byk_trapecio(b, k, k1, Dy0)
                 perim1 = P_byk_trapecio(b, k, k1, Dy1)
                 E = ((Area0 ^ (5 / 3)) / (perim0 ^ (2 / 3))) - Kn
                 G = ((Area1 ^ (5 / 3)) / (perim1 ^ (2 / 3))) - Kn
 
                 If (E * G < 0) Then
-                    Dy2 = (vioren + Dy1) / 2
+                    Dy2 = (Dy0 + Dy1) / 2
                     Area1 = A_byk_trapecio(b, k, k1, Dy1)
                     area2 = A_byk_trapecio(b, k, k1, Dy2)
                     perim1 = P_byk_trapecio(b, k, k1, Dy1)
@@ -43,9 +42,9 @@ Module TN_Trapecial
                         If (G * H > 0) Then
                             Dy1 = Dy2
                         Else
-                            vioren = Dy2
+                            Dy0 = Dy2
                         End If
-                        Dy2 = (vioren + Dy1) / 2
+                        Dy2 = (Dy0 + Dy1) / 2
                         Area1 = A_byk_trapecio(b, k, k1, Dy1)
                         area2 = A_byk_trapecio(b, k, k1, Dy2)
                         perim1 = P_byk_trapecio(b, k, k1, Dy1)
@@ -56,7 +55,7 @@ Module TN_Trapecial
                 Else
                     ' Each failed pass tests the next doubling, with the bracket running from Dy1
                     ' to 2·Dy1.
-                    vioren = Dy1
+                    Dy0 = Dy1
                     Dy1 = Dy1 * 2
                 End If
             Next L

@@ -4,47 +4,47 @@ Module perfil_hy
     ''' equals yc and y equals both. Zero and negative slopes always give 1.
     ''' </summary>
     Public Function direccion_hy(ByVal yn As Double, ByVal yc As Double, ByVal y As Double, ByVal S As Double, ByVal perf As String) As Integer
-        Dim vii As Integer = 1
+        Dim m As Integer = 1
         If S > 0 Then
             If yn > yc Then
                 If y > yn Then
-                    vii = -1
+                    m = -1
                 ElseIf y < yn And y >= yc Then
-                    vii = 1
+                    m = 1
                 Else
-                    vii = 1
+                    m = 1
                 End If
             ElseIf yn < yc Then
                 ' On a steep slope every depth above yn gives -1.
                 If y > yn And y > yc Then
-                    vii = -1
+                    m = -1
                 ElseIf y <= yc And y > yn Then
-                    vii = -1
+                    m = -1
                 Else
-                    vii = 1
+                    m = 1
                 End If
             ElseIf yc = yn Then
                 If y > yc Then
-                    vii = -1
+                    m = -1
                 ElseIf y = yc Then
-                    vii = 0
+                    m = 0
                 Else
-                    vii = 1
+                    m = 1
                 End If
             End If
         ElseIf S < 0 Then
             If y >= yc Then
-                vii = 1
+                m = 1
             Else
-                vii = 1
+                m = 1
             End If
         Else
             If y >= yc Then
-                vii = 1
+                m = 1
             Else
-                vii = 1
+                m = 1
             End If
         End If
-        Return vii
+        Return m
     End Function
 End Module
