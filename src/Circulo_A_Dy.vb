@@ -1,6 +1,5 @@
 Module Circulo_A_Dy
     Public Function A_Dy_circulo(D As Double, y As Double) As Double
-        'va
         Dim A As Double 'Area
         Dim alfa As Double
 

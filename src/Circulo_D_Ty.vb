@@ -1,6 +1,5 @@
 Module Circulo_D_Ty
     Public Function D_Ty_circulo(T As Double, y As Double) As Double
-        'va
         Dim D As Double
         If y <= 0 Then
             D = 0

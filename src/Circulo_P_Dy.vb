@@ -1,6 +1,5 @@
 Module Circulo_P_Dy
     Public Function P_Dy_Circulo(D As Double, y As Double) As Double
-        'va
         Dim P As Double
         Dim alfa As Double
         If y <= 0 Then

@@ -1,6 +1,5 @@
 Module Circulo_R_Dy
     Public Function R_Dy_Circulo(D As Double, y As Double) As Double
-        'va
         Dim R, A, P As Double
         Dim alfa As Double
         If y <= 0 Then

@@ -1,6 +1,5 @@
 Module Circulo_T_Dy
     Public Function T_Dy_Circulo(D As Double, y As Double) As Double
-        'va
         Dim T As Double
         If y <= 0 Then
             T = 0

@@ -1,6 +1,5 @@
 Module Circulo_Y_inferior_TD
     Public Function y_inferior_TD_circulo(T As Double, D As Double) As Double
-        'va
         Dim y As Double
         If T > D Then
             y = 0

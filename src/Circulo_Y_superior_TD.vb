@@ -1,6 +1,5 @@
 Module Circulo_Y_superior_TD
     Public Function y_superior_TD_circulo(T As Double, D As Double) As Double
-        'va
         Dim y As Double
         If T > D Then
             y = 0

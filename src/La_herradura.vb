@@ -5,7 +5,7 @@ Module herradura_A_Dy
     ''' while a negative depth or D = 0 gives NaN.
     ''' </summary>
     Public Function A_Dy_herradura(ByVal D As Double, ByVal y As Double) As Double
-        Dim p1, p2, p3, alpha2, ts, ys, ps, x1, x2, x3 As Double
+        Dim p1, p2, p3, ts, ys, ps, x1, x2, x3 As Double
         If y > D Then
             A_Dy_herradura = 0
         Else
@@ -37,7 +37,6 @@ Module herradura_A_Dy
             Else
                 ys = ts
                 ps = (1 / 2) * D
-                alpha2 = y
                 x1 = (ys - D) / D
                 p1 = (ys - D) * ((ys * (2 * D - ys)) ^ 0.5) + ((D ^ 2) * Math.Atan(x1 / Math.Sqrt(-x1 * x1 + 1)))
                 p1 = p1 + ((Math.PI * (D ^ 2)) / 2)
@@ -47,8 +46,8 @@ Module herradura_A_Dy
                 p2 = p2 - (((2 * ys) - D) / 4) * ((3 * (D ^ 2) + (4 * D * ys) - (4 * (ys ^ 2))) ^ 0.5) - ((D ^ 2) * Math.Atan(x2 / Math.Sqrt(-x2 * x2 + 1))) - (D * (ps - ys))
                 ' At y = D/2, x3 is 0 and p3 is 0. At y = D, x3 = 1 and p3 = πD²/8, so D = 2 adds
                 ' π/2.
-                x3 = ((2 * alpha2) - D) / D
-                p3 = (((2 * alpha2) - D) / 2) * ((D * alpha2 - (alpha2 ^ 2)) ^ 0.5) + ((D ^ 2) / 4) * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
+                x3 = ((2 * y) - D) / D
+                p3 = (((2 * y) - D) / 2) * ((D * y - (y ^ 2)) ^ 0.5) + ((D ^ 2) / 4) * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
             End If
             A_Dy_herradura = p1 + p2 + p3
         End If
@@ -368,7 +367,7 @@ Module herradura_P_Dy
     ''' y = 0 gives 0.
     ''' </summary>
     Public Function P_Dy_herradura(ByVal D As Double, ByVal y As Double) As Double
-        Dim p1, p2, p3, alpha2, ts, ys, ps, x1, x2, x3 As Double
+        Dim p1, p2, p3, ts, ys, ps, x1, x2, x3 As Double
         If y > D Then
             P_Dy_herradura = 0
         Else
@@ -392,13 +391,12 @@ Module herradura_P_Dy
             Else
                 ys = ts
                 ps = (1 / 2) * D
-                alpha2 = y
                 x1 = (ys - D) / D
                 p1 = 2 * D * (Math.Atan(x1 / Math.Sqrt(-x1 * x1 + 1)) + 1.5707963267945)
                 x1 = (2 * ps - D) / (2 * D)
                 x2 = (2 * ys - D) / (2 * D)
                 p2 = 2 * D * (Math.Atan(x1 / Math.Sqrt(-x1 * x1 + 1)) - Math.Atan(x2 / Math.Sqrt(-x2 * x2 + 1)))
-                x3 = (2 * alpha2 - D) / D
+                x3 = (2 * y - D) / D
                 ' p3 runs from 0 at y = D/2 to πD/2 at y = D.
                 p3 = D * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
             End If
@@ -409,7 +407,7 @@ End Module
 Module herradura_R_Dy
     Public Function R_Dy_herradura(ByVal D As Double, ByVal y As Double) As Double 'Radio Hidraulico punto 5- Areas y perimetros mojados pag 296 24 apendice-hidraulica fluidos de frank white
         'ojo para ver que formula de perimetro soportan algunos radios hidraulicos podrian ser negativos r=A/pm=(inf)/cota
-        Dim A, A1, A2, A3, alpha2, Pm1, Pm2, Pm3, ts, ys, ps, Pm, x1, x2, x3 As Double
+        Dim A, A1, A2, A3, Pm1, Pm2, Pm3, ts, ys, ps, Pm, x1, x2, x3 As Double
         If y > D Then
             R_Dy_herradura = 0
         Else
@@ -446,7 +444,6 @@ Module herradura_R_Dy
 
                 ys = ts
                 ps = (1 / 2) * D
-                alpha2 = y
                 x1 = (ys - D) / D
                 A1 = (ys - D) * ((ys * (2 * D - ys)) ^ 0.5) + ((D ^ 2) * Math.Atan(x1 / Math.Sqrt(-x1 * x1 + 1)))
                 A1 = A1 + ((3.141592653589 * (D ^ 2)) / 2)
@@ -460,8 +457,8 @@ Module herradura_R_Dy
                 x1 = (2 * ps - D) / (2 * D)
                 x2 = (2 * ys - D) / (2 * D)
                 Pm2 = 2 * D * (Math.Atan(x1 / Math.Sqrt(-x1 * x1 + 1)) - Math.Atan(x2 / Math.Sqrt(-x2 * x2 + 1)))
-                x3 = (2 * alpha2 - D) / D
-                A3 = (((2 * alpha2 - D) / 2) * ((D * alpha2 - (alpha2 ^ 2)) ^ 0.5)) + ((D ^ 2) / 4) * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
+                x3 = (2 * y - D) / D
+                A3 = (((2 * y - D) / 2) * ((D * y - (y ^ 2)) ^ 0.5)) + ((D ^ 2) / 4) * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
                 Pm3 = D * (Math.Atan(x3 / Math.Sqrt(-x3 * x3 + 1)))
             End If
             A = A1 + A2 + A3
