@@ -254,7 +254,7 @@ Partial Public Class FGV
     End Sub
 
 
-    Private Sub AcercaDeToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click
+    Private Sub AcercaDeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click
         Acerca_de.Show()
     End Sub
 

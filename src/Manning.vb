@@ -19,7 +19,7 @@ Public Class Manning
     ''' previous category's entries are cleared. Matching is by exact text, so every string here
     ''' must equal the designer's ComboBox1 items character for character.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Pressing Enter on this tab now runs Aceptar for the tabulated value.
         Me.AcceptButton = Button1
         ' "Cemento pulido" and "Cemento mortero" also appear in the closed-conduit list. The
@@ -238,7 +238,7 @@ Public Class Manning
     ''' tests are independent Ifs rather than an Else chain, and at most one pair matches. If none
     ''' matches, TextBox1 and the picture keep whatever they showed before.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
 
         If ComboBox1.Text = "Conductos cerrados que fluyen parcialmente llenos" And ComboBox2.Text = "Latón" Then
             ' The numeric literal is turned into text implicitly with the current culture's
@@ -765,7 +765,7 @@ Public Class Manning
     ''' Accepts the tabulated value from tab 1. TextBox1 is copied as it stands, and stays empty if
     ''' no material was ever matched.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Hide keeps this instance and its field values alive; it does not close or dispose the
         ' form.
         Me.Hide()
@@ -794,7 +794,7 @@ Public Class Manning
     ''' Reparses on every keystroke. Val reads leading digits with "." as the decimal separator and
     ''' yields 0 for empty or non-numeric text, so a blank box computes n = 0.
     ''' </summary>
-    Private Sub TextBox2_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         ks = Val(TextBox2.Text)
         Me.AcceptButton = Button4
     End Sub
@@ -804,7 +804,7 @@ Public Class Manning
     ''' coefficient depends on which size was chosen. Example: ks = 64 mm gives 64^(1/6) = 2 and n =
     ''' 0.0119 × 2 = 0.0238, while a mean diameter of 64 mm gives 0.034 × 2 = 0.068.
     ''' </summary>
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Only the six designer texts of ComboBox3 match. With the prompt text still showing, no
         ' branch runs and TextBox10 keeps its previous result.
         If ComboBox3.Text = "Rugosidad equivalente (ks) en mm" Then

@@ -325,7 +325,7 @@ Partial Public Class Vertedores
     End Sub
 #End Region
 
-    Private Sub AcercaDeToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles AcercaDeToolStripMenuItem.Click
+    Private Sub AcercaDeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AcercaDeToolStripMenuItem.Click
         Acerca_de.Show()
     End Sub
 
