@@ -1,26 +1,26 @@
 Module Y_alterno_Circular
     ''' <summary>
-    ''' Bisection finds the depth on the other side of Max1 with the same specific energy as y,
+    ''' Bisection finds the depth on the other side of yc with the same specific energy as y,
     ''' using the circular area.
     ''' </summary>
     Public Function Y_a_Circular(D As Double, g As Double, y As Double, Q As Double, alpha As Double, theta As Double) As Double
-        Dim y1, y2, y3, tol, Ea1, Ea2, Ea3, Energia_alt1, Max1, Min1, Pasitos, Yal As Double
+        Dim y1, y2, y3, tol, Ea1, Ea2, Ea3, kc, yc, IterMax, Pasitos As Double
 
         tol = 1.0E-15 'Margen de error
-        Energia_alt1 = (alpha * Q ^ 2) / (g * Math.Cos(theta)) 'Calcula la energia
-        ' Max1 splits the search. Depths below it are matched above Max1 up to 1000, and depths
-        ' above it are matched between 0 and Max1.
-        Max1 = TC_Circular.Circular_TC(D, Energia_alt1)
+        kc = (alpha * Q ^ 2) / (g * Math.Cos(theta))
+        ' yc splits the search. Depths below it are matched above yc up to 1000, and depths
+        ' above it are matched between 0 and yc.
+        yc = TC_Circular.Circular_TC(D, kc)
 
-        If y < Max1 Then        'Asignacion de intervalos
-            y1 = Max1 + tol
+        If y < yc Then        'Asignacion de intervalos
+            y1 = yc + tol
             y2 = 1000
-        ElseIf y > Max1 Then
+        ElseIf y > yc Then
             y1 = 0
-            y2 = Max1 - tol
-        ElseIf y = Max1 Then
-            y1 = Max1
-            y2 = Max1
+            y2 = yc - tol
+        ElseIf y = yc Then
+            y1 = yc
+            y2 = yc
         End If
 
         y3 = (y1 + y2) / 2
@@ -30,10 +30,10 @@ Module Y_alterno_Circular
         Ea3 = Energia_especifica.Energia_Esp(Circulo_A_Dy.A_Dy_circulo(D, y3), g, y3, Q, alpha, theta) - Energia_especifica.Energia_Esp(Circulo_A_Dy.A_Dy_circulo(D, y), g, y, Q, alpha, theta)
 
         Pasitos = 1
-        Min1 = 1000
+        IterMax = 1000
 
         ' The loop stops on a residual below tol or after 999 halvings.
-        Do While Math.Abs(Ea3) >= tol And Pasitos < Min1
+        Do While Math.Abs(Ea3) >= tol And Pasitos < IterMax
 
             Pasitos = Pasitos + 1        'Proceso de encontrar la Y verdadera por le metodo biseccion
 
@@ -51,11 +51,10 @@ Module Y_alterno_Circular
 
         Loop
 
-        Yal = y3
         ' The depth is still returned after the warning.
         If y3 >= D Then MsgBox("El tirante alterno, no se puede presentar debido a que es mayor que el diámetro")
 
-        Return Yal
+        Return y3
 
     End Function
 End Module
