@@ -36,7 +36,7 @@ Module Graficacion_Circular
         ReDim Yp(n)
         ReDim Ep(n)
 
-        Dim M, Ny As Double
+        Dim M As Double
         Dim etiq As String
 
         Dim Lapiz_Curva As New System.Drawing.Pen(Drawing.Color.Blue, 3) 'lápiz para curva
@@ -53,8 +53,6 @@ Module Graficacion_Circular
         Dim Xa As Double
         Dim Yat2 As Double
         Dim A As Double
-        Dim Yat As Double
-        Dim Ev As Double
         Dim Ece As Integer
         Dim Ycp As Integer
         Dim Yap As Integer
@@ -105,7 +103,6 @@ Module Graficacion_Circular
             '*********************************************************************************
 
             ' Datos iniciales y primera transformación a pixeles
-            Ev = Yc(0)
             ' M = 290/|D| pixels per unit, shared by both axes so that E = y stays at 45°. For
             ' D=2, M is 145.
             Xa = D
@@ -113,11 +110,9 @@ Module Graficacion_Circular
             A = A_Dy_circulo(D, Math.Abs(Y1))
             Yat2 = Energia_Esp(A, g, Math.Abs(Y1), Q, alpha, theta) / Math.Cos(theta)
             ' Energy at the given depth y, divided by cos θ like the curve points.
-            Yat = Ec(0)
 
             'Cálculo de los factores de escala y de corrección para las superficie de dibujo
-            M = Math.Abs(-290) / Math.Abs(Xa) 'Factor de escala para dibujo sobre eje X
-            Ny = Math.Abs(190) / Math.Abs(Yat - Yat2) 'Factor de escala para dibujo sobre eje Y
+            M = 290 / Math.Abs(Xa) 'Factor de escala para dibujo sobre eje X
 
             'Transforma la primera pareja de puntos a pixeles sobre la superficie de dibujo
             Yp(0) = M * Yc(0) 'Transformación vectorial

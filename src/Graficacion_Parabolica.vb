@@ -13,12 +13,12 @@ Module Graficacion_Parabolica
 
         Const I As Double = 100 'Pasos
         Dim x(I) As Double 'Define el arreglo de x
-        Dim A1, E(I), Ys, E1, EE As Double 'Declara variables
+        Dim A1, E(I), Ys, E1 As Double 'Declara variables
         Dim E0 As Integer
 
         Dim x1 As Integer
-        Dim No_grax_ti, Znx1 As Double
-        Dim RutaB As String
+        Dim M As Double
+        Dim etiq As String
         Dim Lapiz As Pen = New Pen(Color.Blue, 3)
         Dim Fuente As Font = New Font("Courier New", 8)
         Dim index As Integer
@@ -50,27 +50,25 @@ Module Graficacion_Parabolica
         ytic = x(I)
         A1 = Parabola_A_yK.A_yk_parabola(Math.Abs(yc), K)
         E1 = Energia_especifica.Energia_Esp(A1, g, Math.Abs(yc), Q, alpha, theta) / Math.Cos(theta)
-        EE = E(0)
         ' Pixels per unit over the deepest tabulated depth, shared by both axes. yc = 1.5 gives
         ' 26.
-        No_grax_ti = Math.Abs(-260) / Math.Abs(ytic)
-        Znx1 = Math.Abs(190) / Math.Abs(EE - E1)
+        M = 260 / Math.Abs(ytic)
 
-        Dx1(0) = No_grax_ti * x(0)
-        DY1(0) = No_grax_ti * E(0)
+        Dx1(0) = M * x(0)
+        DY1(0) = M * E(0)
 
         For index = 1 To I
 
-            Dx1(index) = No_grax_ti * x(index)
-            DY1(index) = No_grax_ti * E(index)
+            Dx1(index) = M * x(index)
+            DY1(index) = M * E(index)
             ' Energy is the horizontal coordinate and depth the vertical one, hence DY1 before
             ' Dx1.
             dibujo.DrawLine(Lapiz, DY1(index - 1), Dx1(index - 1), DY1(index), Dx1(index))
 
         Next
 
-        E0 = E1 * No_grax_ti
-        ycero = yc * No_grax_ti
+        E0 = E1 * M
+        ycero = yc * M
         ' Both axes share one scale, so this 45-degree line marks where energy equals depth.
         dibujo.DrawLine(Pens.Magenta, 0, 0, 300, -300) 'Eje Y
 
@@ -87,26 +85,26 @@ Module Graficacion_Parabolica
         ' the energy of Yb.
         If Yb <> 0 Then
             E1 = Math.Round(Energia_especifica.Energia_Esp(Parabola_A_yK.A_yk_parabola(Yb, K), g, Yb, Q, alpha, theta), 6) / Math.Cos(theta)
-            E0 = E1 * No_grax_ti
-            YA1 = Ya * No_grax_ti
-            YB1 = Yb * No_grax_ti
+            E0 = E1 * M
+            YA1 = Ya * M
+            YB1 = Yb * M
             dibujo.DrawLine(Pens.Red, E0, -YA1, E0, -YB1)
 
         End If
 
-        RutaB = 0
+        etiq = 0
         ' index is Integer, so the tick step is rounded to whole pixels.
-        For index = 0 To xc Step No_grax_ti
+        For index = 0 To xc Step M
             dibujo.DrawLine(Pens.Blue, index, 0, index, -5)
-            dibujo.DrawString(RutaB, Fuente, Brushes.Black, index - 5, -18)
-            RutaB = RutaB + 1
+            dibujo.DrawString(etiq, Fuente, Brushes.Black, index - 5, -18)
+            etiq = etiq + 1
         Next
 
-        RutaB = 0
-        For index = 0 To -yce Step -No_grax_ti
+        etiq = 0
+        For index = 0 To -yce Step -M
             dibujo.DrawLine(Pens.Blue, 0, index, 5, index)
-            dibujo.DrawString(RutaB, Fuente, Brushes.Black, 5, index - 5)
-            RutaB = RutaB + 1
+            dibujo.DrawString(etiq, Fuente, Brushes.Black, 5, index - 5)
+            etiq = etiq + 1
         Next
 
         Lapiz.Dispose() : Fuente.Dispose()
