@@ -23,14 +23,14 @@ Public Class graficasEs
         '-----------------------------Creando matriz, escala y limpiando----------------
         dColoreado.Clear(ciFuncion.BackColor)
         '--------------------------------------------------
-        '-------------------Código del dSegmento------------------
+        '-------------------Datos de la curva------------------
         Dim xi, yi, x(), Yp(), Xmax, Xmin, Ymax, Ymin As Single
 
         Dim final As Integer
-        '---------------------Llenando la tabla del dTrapecial-----------------------
+        '---------------------Llenando la tabla de la sección trapecial-----------------------
         '----------------------------------------------------------------------------
         If Es.TabControl1.SelectedTab Is Es.Trapecial Then
-            '---------------Llenando la tabla del dTrapecial-----------------------
+            '---------------Llenando la tabla de la sección trapecial-----------------------
             For Each fila In Es.DataGridView5.Rows
                 ' Each row grows both arrays by one, so x and Yp always stay the same length.
                 ReDim Preserve x(i)
@@ -52,7 +52,7 @@ Public Class graficasEs
             i = final + 1
             '----------------------------------------------
         ElseIf Es.TabControl1.SelectedTab Is Es.TabPage2 Then
-            '---------------Llenando la tabla del dSimpson Uno Tercio-----------------------
+            '---------------Llenando la tabla de la sección circular-----------------------
             For Each fila In Es.DataGridView6.Rows
                 ReDim Preserve x(i)
                 ReDim Preserve Yp(i)
@@ -62,7 +62,7 @@ Public Class graficasEs
             Next
             '--------------------------------------------------------------------------
         ElseIf Es.TabControl1.SelectedTab Is Es.TabPage1 Then
-            '----------------Llenando la tabla del dSimpson Tres Octavos----------------
+            '----------------Llenando la tabla de la sección parabólica----------------
             For Each fila In Es.DataGridView7.Rows
                 ReDim Preserve x(i)
                 ReDim Preserve Yp(i)
@@ -72,7 +72,7 @@ Public Class graficasEs
             Next
             '--------------------------------------------------------------------------
         ElseIf Es.TabControl1.SelectedTab Is Es.TabPage3 Then
-            '----------------Llenando la tabla del dTercio Simpson--------------------
+            '----------------Llenando la tabla de la sección de herradura--------------------
             For Each fila In Es.DataGridView8.Rows
                 ReDim Preserve x(i)
                 ReDim Preserve Yp(i)
