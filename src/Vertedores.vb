@@ -248,7 +248,7 @@ Partial Public Class Vertedores
     End Sub
 #End Region
 
-#Region "Cipolletti"
+#Region "Circular"
 
     Private Sub TextBox19_TextChanged(sender As Object, e As EventArgs) Handles TextBox19.TextChanged
         D = Val(TextBox19.Text)
@@ -315,7 +315,7 @@ Partial Public Class Vertedores
             TextBox27.Text = ""
         Else
             ' Q grows with the square root of a and linearly with h.
-            Q = Math.PI * Math.Sqrt(19.62) * mu * (a ^ 0.5) * h
+            Q = Math.PI * Math.Sqrt(2 * g) * mu * (a ^ 0.5) * h
 
             TextBox26.Text = Math.Round(mu, 6)
             TextBox27.Text = Math.Round(Q, 6)
