@@ -160,7 +160,6 @@ Partial Public Class FGV
                 End If
 
                 yf = FGV_condiciones(yn, y, yc, yn, perf)
-                L = Val(TextBox21.Text)
 
             End If
             ' Integration toward the boundary depth uses 100 depth steps. For example, y = 0.5 and
@@ -464,7 +463,6 @@ Partial Public Class FGV
             End If
 
             yf = FGV_condiciones(yn, y, yc, yn, perf)
-            L = Val(TextBox34.Text)
 
         End If
         ' This sets 100 depth steps between the start depth and the boundary depth.

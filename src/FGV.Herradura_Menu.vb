@@ -205,7 +205,6 @@ Partial Public Class FGV
                     End If
                 End If
                 yf = (FGV_condiciones(yn, y, yc, yn, perf))
-                L = Val(TextBox45.Text)
 
             End If
 

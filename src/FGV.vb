@@ -234,8 +234,6 @@ Partial Public Class FGV
                 End If
             End If
             yf = FGV_condiciones(yn, y, yc, yn, perf)
-            ' L is read again here because only this option uses the section length.
-            L = Val(TextBox12.Text)
         End If
 
 
